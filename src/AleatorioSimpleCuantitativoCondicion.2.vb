@@ -453,4 +453,35 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         End Try
 
     End Sub
+
+    'Evalúa un número, o dos números unidos por " + ", " - ", " * " o " / "
+    Private Function evaluar(ByVal expresion As String, ByRef txtControl As TextBox, ByRef hay_error As Boolean) As Double
+        ErrorProvider1.SetError(txtControl, "")
+        hay_error = False
+        expresion = expresion.Trim
+        Dim operador As String = ""
+        For Each op As String In New String() {" + ", " - ", " * ", " / "}
+            If operador = "" And expresion.Contains(op) Then operador = op
+        Next
+        Try
+            If operador = "" Then Return CDbl(expresion)
+            Dim calc() As String = Split(expresion, operador)
+            Dim a As Double = CDbl(calc(0).Replace(" ", ""))
+            Dim b As Double = CDbl(calc(1).Replace(" ", ""))
+            Select Case operador
+                Case " + " : Return a + b
+                Case " - " : Return a - b
+                Case " * " : Return a * b
+                Case Else : Return a / b
+            End Select
+        Catch ex As Exception
+            hay_error = True
+            If operador = "" Then
+                ErrorProvider1.SetError(txtControl, "Error: Dato incorrecto")
+            Else
+                ErrorProvider1.SetError(txtControl, "Expresión matemática incorrecta")
+            End If
+            Return 0
+        End Try
+    End Function
 End Class

@@ -13,6 +13,12 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     ''' Read in lstMuestras_DoubleClick to decide whether the edit dialog may change the condition.
     ''' </summary>
     Public condicionSiNo As Boolean
+    ''' <summary>
+    ''' The condition rule set in ConfigMuestASCuanCon, handed to it and taken back from it.
+    ''' </summary>
+    Public condicionNumero As Double
+    Public condicionSentido As String
+    Dim path_fichero As String
 
     Private Sub leerExcel(ByVal direccion As String, ByVal archivo As String)
         Dim lista = 0.0
@@ -544,5 +550,109 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         End With
         Return True
     End Function
+
+    Private Sub btConfiguracionMuestras_Click(sender As Object, e As EventArgs) Handles btConfiguracionMuestras.Click
+        ' The panel reads the current condition on Load and keeps the one the user leaves set.
+        ConfigMuestASCuanCon.ventana = Me
+        ConfigMuestASCuanCon.condicionSiNo = condicionSiNo
+        ConfigMuestASCuanCon.condicionNumero = condicionNumero
+        ConfigMuestASCuanCon.condicionSentido = condicionSentido
+        ConfigMuestASCuanCon.ShowDialog()
+        condicionSiNo = ConfigMuestASCuanCon.condicionSiNo
+        condicionNumero = ConfigMuestASCuanCon.condicionNumero
+        condicionSentido = ConfigMuestASCuanCon.condicionSentido
+        Try
+            realizar_calculos()
+        Catch ex As Exception
+            MsgBox("Se ha producido un error al realizar los cálculos, revíselos.", MsgBoxStyle.Information, "Información")
+        End Try
+    End Sub
+
+    Private Sub cbTipoError_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbTipoError.SelectedIndexChanged
+        Try
+            Dim tipo As String = cbTipoError.Items.Item(cbTipoError.SelectedIndex).ToString
+            pnErrorMedia.Visible = (tipo = "Media")
+            pnErrorTotal.Visible = (tipo = "Total")
+            pnErrorProporcion.Visible = (tipo = "Proporción")
+            pnErrorTotalClase.Visible = (tipo = "Total de la clase")
+            realizar_calculos()
+        Catch ex As Exception
+            MsgBox("Se ha producido un error al seleccionar el error y realizar los cálculos.", MsgBoxStyle.Information, "Información")
+        End Try
+    End Sub
+
+    Private Sub txtTamaPo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTamaPo.KeyPress
+        recalcular_con_intro(e.KeyChar)
+        If InStr(1, "0123456789,-" & Chr(8), e.KeyChar) = 0 Then e.KeyChar = ""
+    End Sub
+
+    Private Sub txtErrorTama_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtErrorTamaMedia.KeyPress, txtErrorTamaTotal.KeyPress, txtErrorTamaProporcion.KeyPress, txtErrorTamaTotalClase.KeyPress
+        recalcular_con_intro(e.KeyChar)
+        ' Also the operators and spaces that evaluar understands.
+        If InStr(1, "0123456789,-+*/ " & Chr(8), e.KeyChar) = 0 Then e.KeyChar = ""
+    End Sub
+
+    Private Sub recalcular_con_intro(ByVal tecla As Char)
+        If tecla = Chr(13) Then
+            Try
+                realizar_calculos()
+            Catch ex As Exception
+                MsgBox("Se ha producido un error al realizar los cálculos, revíselos.", MsgBoxStyle.Information, "Información")
+            End Try
+        End If
+    End Sub
+
+    Private Sub DocumentoA4_PrintPage(sender As Object, e As PrintPageEventArgs) Handles DocumentoA4.PrintPage
+        Try
+            Dim FontEstandar As New Font("Arial", 9.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            Dim FontSubrayado As New Font("Arial", 9.75, FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
+            Dim FontNSubrayado As New Font("Arial", 9.75, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
+            Dim FontPie As New Font("Arial", 6.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            ' Same layout as the qualitative window: 1/100 inch units, 20 per line, one page.
+            Dim ypos As Integer = 40
+            e.Graphics.DrawString(DocumentoA4.DocumentName, FontNSubrayado, Brushes.Black, CSng(250), ypos)
+            ypos = ypos + 40
+            Dim lineas As New List(Of String())
+            lineas.Add(New String() {"", "N: " & txtTamaPo.Text, "n: " & txtTamaMu.Text, "Media muestral: " & txtMediaMuestral.Text, _
+                "Cuasivarianza: " & txtCuasiVarianza.Text, "Proporción: " & txtProporcion.Text, lbRegla.Text})
+            lineas.Add(New String() {"Estimadores", "Media: " & txtEstimadorMedia.Text, "Total: " & txtEstimadorTotal.Text, _
+                "Proporción: " & txtEstimadorProporcion.Text, "Total de la clase: " & txtEstimadorTotalClase.Text})
+            lineas.Add(New String() {"Varianzas estimadas", "Media: " & txtVarianzaMedia.Text, "Total: " & txtVarianzaTotal.Text, _
+                "Proporción: " & txtVarianzaProporcion.Text, "Total de la clase: " & txtVarianzaTotalClase.Text})
+            lineas.Add(New String() {"Errores de estimación", "Media: " & txtErrorMedia.Text, "Total: " & txtErrorTotal.Text, _
+                "Proporción: " & txtErrorProporcion.Text, "Total de la clase: " & txtErrorTotalClase.Text})
+            If intervalos = True Then
+                lineas.Add(New String() {"Intervalos de confianza - Aproximación a la normal (1 - α)%", "Nivel de confianza: " & txtAlfa.Text, _
+                    "Media: " & txtNormalMedia.Text, "Total: " & txtNormalTotal.Text, "Proporción: " & txtNormalProporcion.Text, _
+                    "Total de la clase: " & txtNormalTotalClase.Text})
+                lineas.Add(New String() {"Intervalos de confianza - Tchebychev (1 - α)%", "Nivel de confianza: " & txtAlphaTche.Text, _
+                    "Media: " & txtTcheMedia.Text, "Total: " & txtTcheTotal.Text, "Proporción: " & txtTcheProporcion.Text, _
+                    "Total de la clase: " & txtTcheTotalClase.Text})
+            End If
+            If deter_tama_muestra = True Then
+                lineas.Add(New String() {"Determinación del tamaño de muestra", _
+                    "Media: " & txtTamaMedia.Text & "  (Máximo error admisible: " & txtErrorTamaMedia.Text & " )", _
+                    "Total: " & txtTamaTotal.Text & "  (Máximo error admisible: " & txtErrorTamaTotal.Text & " )", _
+                    "Proporción: " & txtTamaProporcion.Text & "  (Máximo error admisible: " & txtErrorTamaProporcion.Text & " )", _
+                    "Total de la clase: " & txtTamaTotalClase.Text & "  (Máximo error admisible: " & txtErrorTamaTotalClase.Text & " )"})
+            End If
+            For Each bloque As String() In lineas
+                ' The first entry of each block is its underlined heading.
+                If bloque(0) <> "" Then
+                    e.Graphics.DrawString(bloque(0), FontSubrayado, Brushes.Black, CSng(100), ypos)
+                    ypos = ypos + 20
+                End If
+                For i As Integer = 1 To bloque.Length - 1
+                    e.Graphics.DrawString(bloque(i), FontEstandar, Brushes.Black, CSng(100), ypos)
+                    ypos = ypos + 20
+                Next
+                ypos = ypos + 20
+            Next
+            e.Graphics.DrawString("Fecha de impresión: " & Now.ToString("dd/MM/yyyy") & " a las " & Now.ToString("HH:mm:ss"), FontPie, Brushes.Black, CSng(600), CSng(1110))
+            e.Graphics.DrawImage(Principal.Icon.ToBitmap(), 725, 20)
+        Catch ex As Exception
+            MsgBox("Error: No se ha podido pintar en el folio A4 el resultado del muestreo.", MsgBoxStyle.Information, "Información")
+        End Try
+    End Sub
 
 End Class

@@ -49,7 +49,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     Friend WithEvents txtTamaProporcion As System.Windows.Forms.TextBox
     Friend WithEvents Label13 As System.Windows.Forms.Label
 
-    Private Sub AleatorioSimple_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AleatorioSimple_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ''''''**** Inicialización *****'''''''''
         condicionSiNo = False
         condicionNumero = 0

@@ -25,6 +25,7 @@ Partial Class MenuElegirME
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MenuElegirME))
         Me.rdCuantitativo = New System.Windows.Forms.RadioButton
         Me.rdCualitativo = New System.Windows.Forms.RadioButton
+        Me.rdCuantitativoCondicion = New System.Windows.Forms.RadioButton
         Me.btAceptar = New System.Windows.Forms.Button
         Me.btCancelar = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
@@ -54,9 +55,20 @@ Partial Class MenuElegirME
         Me.rdCualitativo.Text = "Muestreo con datos cualitativos"
         Me.rdCualitativo.UseVisualStyleBackColor = True
         '
+        'rdCuantitativoCondicion
+        '
+        Me.rdCuantitativoCondicion.AutoSize = True
+        Me.rdCuantitativoCondicion.Location = New System.Drawing.Point(6, 65)
+        Me.rdCuantitativoCondicion.Name = "rdCuantitativoCondicion"
+        Me.rdCuantitativoCondicion.Size = New System.Drawing.Size(175, 30)
+        Me.rdCuantitativoCondicion.TabIndex = 3
+        Me.rdCuantitativoCondicion.TabStop = True
+        Me.rdCuantitativoCondicion.Text = "Muestreo con datos cuantitativos" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "con condición"
+        Me.rdCuantitativoCondicion.UseVisualStyleBackColor = True
+        '
         'btAceptar
         '
-        Me.btAceptar.Location = New System.Drawing.Point(50, 148)
+        Me.btAceptar.Location = New System.Drawing.Point(50, 186)
         Me.btAceptar.Name = "btAceptar"
         Me.btAceptar.Size = New System.Drawing.Size(75, 23)
         Me.btAceptar.TabIndex = 3
@@ -66,7 +78,7 @@ Partial Class MenuElegirME
         'btCancelar
         '
         Me.btCancelar.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btCancelar.Location = New System.Drawing.Point(165, 148)
+        Me.btCancelar.Location = New System.Drawing.Point(165, 186)
         Me.btCancelar.Name = "btCancelar"
         Me.btCancelar.Size = New System.Drawing.Size(75, 23)
         Me.btCancelar.TabIndex = 4
@@ -88,9 +100,10 @@ Partial Class MenuElegirME
         '
         Me.GroupBox1.Controls.Add(Me.rdCuantitativo)
         Me.GroupBox1.Controls.Add(Me.rdCualitativo)
+        Me.GroupBox1.Controls.Add(Me.rdCuantitativoCondicion)
         Me.GroupBox1.Location = New System.Drawing.Point(50, 62)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(190, 70)
+        Me.GroupBox1.Size = New System.Drawing.Size(190, 108)
         Me.GroupBox1.TabIndex = 6
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Tipos de datos a utilizar"
@@ -101,7 +114,7 @@ Partial Class MenuElegirME
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.btCancelar
-        Me.ClientSize = New System.Drawing.Size(282, 183)
+        Me.ClientSize = New System.Drawing.Size(282, 221)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.btCancelar)
@@ -121,6 +134,7 @@ Partial Class MenuElegirME
     End Sub
     Friend WithEvents rdCuantitativo As System.Windows.Forms.RadioButton
     Friend WithEvents rdCualitativo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdCuantitativoCondicion As System.Windows.Forms.RadioButton
     Friend WithEvents btAceptar As System.Windows.Forms.Button
     Friend WithEvents btCancelar As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -16,6 +16,11 @@ Public Class MenuElegirME
             frmME.MdiParent = Principal
             frmME.Show()
             Me.Close()
+        ElseIf rdCuantitativoCondicion.Checked = True Then
+            Dim frmME As New AleatorioSimpleCuantitativoCondicion
+            frmME.MdiParent = Principal
+            frmME.Show()
+            Me.Close()
         Else
             Dim frmME As New AleatorioSimpleCualitativo
             frmME.MdiParent = Principal

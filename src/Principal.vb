@@ -11,7 +11,7 @@ Public Class Principal
     End Sub
 
     Private Sub AcercaDeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripMenuItem.Click
-        AcercaDe.ShowDialog()
+        Informacion.ShowDialog()
     End Sub
 
     Private Sub Principal_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

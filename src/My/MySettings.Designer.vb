@@ -44,4 +44,18 @@ Namespace My
             End Get
         End Property
     End Class
+
+    'Gives My.Settings to the project.
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.Muestreo_Estadístico.My.MySettings
+            Get
+                Return Global.Muestreo_Estadístico.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
