@@ -59,4 +59,47 @@ Friend Module Ayuda
         Dim metodo As MethodInfo = GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.NonPublic Or BindingFlags.Instance)
         metodo.Invoke(elemento.Owner, New Object() {New ToolStripItemClickedEventArgs(elemento)})
     End Sub
+
+    ''' <summary>
+    ''' Runs abrir, which shows a T modally, and hands that dialog to usar from a timer once it is
+    ''' open; usar ends by closing it.
+    ''' </summary>
+    Public Sub ConDialogo(Of T As Form)(ByVal abrir As Action, ByVal usar As Action(Of T))
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub()
+                                   Dim d As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                                   If d IsNot Nothing Then
+                                       reloj.Stop()
+                                       usar(d)
+                                   End If
+                               End Sub
+        reloj.Start()
+        Try
+            abrir()
+        Finally
+            reloj.Stop()
+            reloj.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Opens a window from MenuElegirME as the user does, and returns it.</summary>
+    Public Function DesdeMenu(Of T As Form)(ByVal opcion As Func(Of MenuElegirME, RadioButton)) As T
+        Ventanas.Principal.Show()
+        Dim menu = Ventanas.MenuElegirME
+        menu.MdiParent = Ventanas.Principal
+        menu.Show()
+        opcion(menu).Checked = True
+        menu.btAceptar.PerformClick()
+        Return Ventanas.Principal.MdiChildren.OfType(Of T).Last()
+    End Function
+
+    Public Function Columna(ByVal lista As ListView, ByVal c As Integer) As String()
+        Return lista.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(c).Text).ToArray()
+    End Function
+
+    ''' <summary>A double click on a control, as the user gives it.</summary>
+    Public Sub DobleClic(ByVal control As Control)
+        Dim metodo As MethodInfo = GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        metodo.Invoke(control, New Object() {EventArgs.Empty})
+    End Sub
 End Module
