@@ -351,11 +351,11 @@ Public Class AleatorioSimpleCualitativo
                 ' ending in \m.xls, that field is slx.m, 5 characters long. The folder is then the
                 ' full name minus those 5 characters and the backslash, and the field is reversed
                 ' back into m.xls.
-                Dim campos_excel() As String = tmpExcel.Split("\")
+                Dim campos_excel() As String = tmpExcel.Split(IO.Path.DirectorySeparatorChar)
                 direccion = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - campos_excel(0).Length - 1)
                 archivo = Reverse(campos_excel(0))
 
-                direccion = direccion + "\"
+                direccion = direccion + IO.Path.DirectorySeparatorChar
 
                 leerExcel(direccion, archivo)
                 realizar_calculos()

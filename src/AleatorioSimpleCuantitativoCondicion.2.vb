@@ -432,13 +432,13 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                 ' (19 characters), separa(0) is the reversed 10-character name, so the folder is
                 ' Substring(0, 19 − 10 − 1) = "C:\datos" and Hoja receives "libro.xlsx".
                 invertido = Reverse(OpenFileDialog1.FileName)
-                separa = invertido.Split("\")
+                separa = invertido.Split(IO.Path.DirectorySeparatorChar)
                 otroLibro = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - separa(0).Length - 1)
                 Hoja = Reverse(separa(0))
 
                 ' The Substring above drops the final separator, so it is restored before the
                 ' folder goes to leerExcel.
-                otroLibro += "\"
+                otroLibro += IO.Path.DirectorySeparatorChar
                 'Salvamos los datos
                 leerExcel(otroLibro, Hoja)
                 ' Recalculates so the output boxes reflect the imported samples before the

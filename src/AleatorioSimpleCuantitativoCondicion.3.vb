@@ -384,13 +384,13 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                 ' piece is "xslx.m" (6), and 15 - 6 - 1 = 8, so directorio is "C:\datos" and
                 ' nombre_fichero is "m.xlsx".
                 invertida = Reverse(OpenFileDialog1.FileName)
-                ruta = invertida.Split("\")
+                ruta = invertida.Split(IO.Path.DirectorySeparatorChar)
                 directorio = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - ruta(0).Length - 1)
                 nombre_fichero = Reverse(ruta(0))
 
                 ' The path is later joined as direccion + archivo with no separator, so the
                 ' backslash dropped by Substring is put back here.
-                directorio = directorio & "\"
+                directorio = directorio & IO.Path.DirectorySeparatorChar
 
                 leerExcelCondicion(directorio, nombre_fichero)
 

@@ -203,11 +203,11 @@ Public Class ConfigMuestASCualitativo
                 ' For "C:\datos\m.xls" (14 chars), array(0) is "slx.m" (5), so direccion is the
                 ' first 14 - 5 - 1 = 8 chars, "C:\datos", and archivo is "m.xls".
                 invertido = Reverse(OpenFileDialog1.FileName)
-                Dim array() As String = invertido.Split("\")
+                Dim array() As String = invertido.Split(IO.Path.DirectorySeparatorChar)
                 direccion = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - array(0).Length - 1)
                 archivo = Reverse((array(0)))
                 ' The trailing backslash lets direccion & archivo rebuild the full path.
-                direccion += "\"
+                direccion += IO.Path.DirectorySeparatorChar
                 path_fichero = direccion & archivo
                 txtFicheroSeleccionado.Text = archivo
                 ' Load disables this button, so an Excel import is only possible after a file has

@@ -288,13 +288,13 @@ Public Class ConfigMuestASCuanCon
                 Dim trozos() As String
                 Dim archivoCambiado As String = ""
                 archivoCambiado = Reverse(OpenFileDialog1.FileName)
-                trozos = archivoCambiado.Split("\"c)
+                trozos = archivoCambiado.Split(IO.Path.DirectorySeparatorChar)
                 ' For "C:\datos\libro.xlsx", trozos(0) is "xslx.orbil". So archivo is
                 ' "libro.xlsx", and direccion becomes "C:\datos\" once the separator is appended
                 ' below.
                 direccion = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - trozos(0).Length - 1)
                 archivo = Reverse(trozos(0))
-                direccion = direccion & "\"
+                direccion = direccion & IO.Path.DirectorySeparatorChar
                 path_fichero = direccion & archivo
                 txtFicheroSeleccionado.Text = archivo
                 ' Import is enabled only after a file has been picked, since the path fields it

@@ -211,14 +211,14 @@ Public Class ConfigMuestASCuanNoCon
                 aux = ""
 
                 aux = Reverse(OpenFileDialog1.FileName)
-                l_aux = aux.Split("\")
+                l_aux = aux.Split(IO.Path.DirectorySeparatorChar)
 
                 ' Example: for "C:\datos\libro.xlsx" (19 chars), the reversed first segment is
                 ' "xslx.orbil" (10 chars), so Substring(0, 19 - 10 - 1) gives "C:\datos".
                 direccion = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - l_aux(0).Length - 1)
                 archivo = Reverse(l_aux(0))
 
-                direccion = direccion & "\"
+                direccion = direccion & IO.Path.DirectorySeparatorChar
                 path_fichero = direccion & archivo
 
                 txtFicheroSeleccionado.Text = archivo

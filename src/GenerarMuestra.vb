@@ -633,13 +633,13 @@ Public Class GenerarMuestra
                 ' characters), the reversed text splits on "\" into parts whose first part is
                 ' "xslx.bop", 8 characters long.
                 auxiliar = Reverse(OpenFileDialog1.FileName)
-                Dim datos() As String = auxiliar.Split("\"c)
+                Dim datos() As String = auxiliar.Split(IO.Path.DirectorySeparatorChar)
 
                 ' Continuing the example: Substring(0, 17 - 8 - 1) gives "C:\datos". The "\" is
                 ' added back below, and archivo becomes "pob.xlsx".
                 direccion = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - datos(0).Length - 1)
                 archivo = Reverse(datos(0))
-                direccion = direccion & "\"
+                direccion = direccion & IO.Path.DirectorySeparatorChar
 
                 ' Imported values are appended to whatever the population already holds; nothing
                 ' is cleared first.

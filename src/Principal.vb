@@ -73,7 +73,7 @@ Public Class Principal
 
     ''' <summary>
     ''' Runs only when a spreadsheet path was passed at startup; any failure, including a null path
-    ''' or one with no backslash, ends in the generic error message.
+    ''' or one with no folder separator, ends in the generic error message.
     ''' </summary>
     Private Sub Principal_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
@@ -92,11 +92,11 @@ Public Class Principal
                 ' Reversing puts the file name in the first piece. For "C:\datos\pob.xls",
                 ' trozos(0) is "slx.bop" (7 chars), so ruta keeps 16 - 7 - 1 = 8 chars,
                 ' "C:\datos".
-                Dim trozos() As String = invertido.Split("\")
+                Dim trozos() As String = invertido.Split(IO.Path.DirectorySeparatorChar)
                 ruta = ruta_fichero.Substring(0, ruta_fichero.Length - trozos(0).Length - 1)
                 fichero_xls = Reverse(trozos(0))
                 ' The folder is passed with its trailing backslash, separate from the file name.
-                ruta = ruta & "\"
+                ruta = ruta & IO.Path.DirectorySeparatorChar
                 GenerarMuestra.leerExcel(ruta, fichero_xls)
                 ' The quantity box starts at the full population size just read.
                 GenerarMuestra.txtCantidad.Text = GenerarMuestra.lstPoblacion.Items.Count()

@@ -102,4 +102,16 @@ Friend Module Ayuda
         Dim metodo As MethodInfo = GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
         metodo.Invoke(control, New Object() {EventArgs.Empty})
     End Sub
+
+    ''' <summary>The folder of the test workbooks, ending in its separator, as the imports pass it.</summary>
+    Public ReadOnly Property CarpetaDatos As String
+        Get
+            Return IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../datos")) & IO.Path.DirectorySeparatorChar
+        End Get
+    End Property
+
+    ''' <summary>Calls a private method of the program, for the imports that start in a file dialog.</summary>
+    Public Sub Llamar(ByVal objeto As Object, ByVal metodo As String, ParamArray argumentos() As Object)
+        objeto.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objeto, argumentos)
+    End Sub
 End Module
