@@ -6,7 +6,7 @@ dotnet build tests/MuestreoEstadistico.Tests -nologo -v q
 export LANG=es_ES.UTF-8 MONO_IOMAP=all
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/MuestreoEstadistico.Tests/bin/Debug/net48/MuestreoEstadistico.Tests.dll "$@" | tee /tmp/muestreo-tests.log
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/MuestreoEstadistico.Tests/bin/Debug/net48/MuestreoEstadistico.Tests.dll -noshadow "$@" | tee /tmp/muestreo-tests.log
 code=${PIPESTATUS[0]}
 set -e
 # The runner's summary as a plain count line.

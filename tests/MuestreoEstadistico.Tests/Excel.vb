@@ -52,6 +52,7 @@ Public Class Excel
     <Fact>
     Public Sub ConfigMuestASCuanCon_importa_desde_la_fila_2()
         Dim v = DesdeMenu(Of AleatorioSimpleCuantitativoCondicion)(Function(m) m.rdCuantitativoCondicion)
+        Ventanas.ConfigMuestASCuanCon = Nothing
         Dim c = Ventanas.ConfigMuestASCuanCon
         c.ventana = v
         c.Show()
