@@ -349,7 +349,7 @@ Public Class AleatorioSimpleCualitativo
                 tmpExcel = Reverse(OpenFileDialog1.FileName)
                 ' The reversed name is split so that its first field is the file name. For a path
                 ' ending in \m.xls, that field is slx.m, 5 characters long. The folder is then the
-                ' full name minus those 5 characters and the backslash, and the field is reversed
+                ' full name minus those 5 characters and the separator, and the field is reversed
                 ' back into m.xls.
                 Dim campos_excel() As String = tmpExcel.Split(IO.Path.DirectorySeparatorChar)
                 direccion = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - campos_excel(0).Length - 1)

@@ -44,7 +44,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         Dim objetoExcel As Object
 
         objetoExcel = CreateObject("Excel.Application")
-        ' direccion must end with a backslash, and archivo must be the bare file name, because it
+        ' direccion must end with a folder separator, and archivo must be the bare file name, because it
         ' also indexes Workbooks below.
         objetoExcel.Workbooks.Open(FileName:=direccion + archivo)
 
@@ -389,7 +389,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                 nombre_fichero = Reverse(ruta(0))
 
                 ' The path is later joined as direccion + archivo with no separator, so the
-                ' backslash dropped by Substring is put back here.
+                ' separator dropped by Substring is put back here.
                 directorio = directorio & IO.Path.DirectorySeparatorChar
 
                 leerExcelCondicion(directorio, nombre_fichero)
@@ -561,11 +561,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         condicionSiNo = ConfigMuestASCuanCon.condicionSiNo
         condicionNumero = ConfigMuestASCuanCon.condicionNumero
         condicionSentido = ConfigMuestASCuanCon.condicionSentido
-        Try
-            realizar_calculos()
-        Catch ex As Exception
-            MsgBox("Se ha producido un error al realizar los cálculos, revíselos.", MsgBoxStyle.Information, "Información")
-        End Try
+        btRecalcular_Click(sender, e)
     End Sub
 
     Private Sub cbTipoError_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbTipoError.SelectedIndexChanged
@@ -593,13 +589,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     End Sub
 
     Private Sub recalcular_con_intro(ByVal tecla As Char)
-        If tecla = Chr(13) Then
-            Try
-                realizar_calculos()
-            Catch ex As Exception
-                MsgBox("Se ha producido un error al realizar los cálculos, revíselos.", MsgBoxStyle.Information, "Información")
-            End Try
-        End If
+        If tecla = Chr(13) Then btRecalcular_Click(Nothing, EventArgs.Empty)
     End Sub
 
     Private Sub DocumentoA4_PrintPage(sender As Object, e As PrintPageEventArgs) Handles DocumentoA4.PrintPage

@@ -206,7 +206,7 @@ Public Class ConfigMuestASCualitativo
                 Dim array() As String = invertido.Split(IO.Path.DirectorySeparatorChar)
                 direccion = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.Length - array(0).Length - 1)
                 archivo = Reverse((array(0)))
-                ' The trailing backslash lets direccion & archivo rebuild the full path.
+                ' The trailing separator lets direccion & archivo rebuild the full path.
                 direccion += IO.Path.DirectorySeparatorChar
                 path_fichero = direccion & archivo
                 txtFicheroSeleccionado.Text = archivo

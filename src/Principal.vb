@@ -95,7 +95,7 @@ Public Class Principal
                 Dim trozos() As String = invertido.Split(IO.Path.DirectorySeparatorChar)
                 ruta = ruta_fichero.Substring(0, ruta_fichero.Length - trozos(0).Length - 1)
                 fichero_xls = Reverse(trozos(0))
-                ' The folder is passed with its trailing backslash, separate from the file name.
+                ' The folder is passed with its trailing separator, separate from the file name.
                 ruta = ruta & IO.Path.DirectorySeparatorChar
                 GenerarMuestra.leerExcel(ruta, fichero_xls)
                 ' The quantity box starts at the full population size just read.
