@@ -18,20 +18,26 @@ Public Class AleatorioSimpleCuantitativoNoCondicion
         ErrorProvider1.SetError(txtTamaPo, "")
         txtTamaMu.Text = lstMuestras.Items.Count
         If lstMuestras.Items.Count >= 2 Then
+            Dim N As Double
             Try
-                Dim tamaño_p0 As Double = CDbl(txtTamaPo.Text)
+                N = CDbl(txtTamaPo.Text)
             Catch ex As Exception
                 ErrorProvider1.SetError(txtTamaPo, "Error: Introducir dato")
                 Exit Sub
             End Try
-            txtMediaMuestral.Text = Round(media(), 4)
-            txtCuasiVarianza.Text = Round(cuasivarianza(), 4)
-            txtEstimadorMedia.Text = Round(media(), 4)
-            txtEstimadorTotal.Text = Round(CDbl(txtTamaPo.Text) * media(), 4)
-            txtVarianzaMedia.Text = Round(varianzaMedia(), 4)
-            txtVarianzaTotal.Text = Round(varianzaMedia() * CDbl(txtTamaPo.Text) ^ 2, 4)
-            txtErrorMedia.Text = Round(Sqrt(varianzaMedia()), 4)
-            txtErrorTotal.Text = Round(Sqrt(varianzaMedia() * CDbl(txtTamaPo.Text) ^ 2), 4)
+            Dim n_muestra As Double = lstMuestras.Items.Count
+            Dim media_muestral As Double = media()
+            Dim cuasi_varianza As Double = cuasivarianza(media_muestral)
+            ' Variance of the mean's estimator, (N − n)·S²/(N·n); the total's is N² times it.
+            Dim varianza_media As Double = ((N - n_muestra) * cuasi_varianza) / (N * n_muestra)
+            txtMediaMuestral.Text = Round(media_muestral, 4)
+            txtCuasiVarianza.Text = Round(cuasi_varianza, 4)
+            txtEstimadorMedia.Text = Round(media_muestral, 4)
+            txtEstimadorTotal.Text = Round(N * media_muestral, 4)
+            txtVarianzaMedia.Text = Round(varianza_media, 4)
+            txtVarianzaTotal.Text = Round(varianza_media * N ^ 2, 4)
+            txtErrorMedia.Text = Round(Sqrt(varianza_media), 4)
+            txtErrorTotal.Text = Round(Sqrt(varianza_media * N ^ 2), 4)
         Else
             For Each caja As TextBox In New TextBox() {txtMediaMuestral, txtCuasiVarianza, txtEstimadorMedia, txtEstimadorTotal, _
                                                       txtVarianzaMedia, txtVarianzaTotal, txtErrorMedia, txtErrorTotal}
@@ -50,19 +56,12 @@ Public Class AleatorioSimpleCuantitativoNoCondicion
     End Function
 
     'Calcula la cuasivarianza muestral: (Σx² − n·x̄²)/(n − 1)
-    Private Function cuasivarianza() As Double
+    Private Function cuasivarianza(ByVal media_muestral As Double) As Double
         Dim cv As Double = 0
         For i As Integer = 0 To lstMuestras.Items.Count - 1
             cv += CDbl(lstMuestras.Items.Item(i).SubItems.Item(0).Text) ^ 2
         Next
-        Return (cv - lstMuestras.Items.Count * media() ^ 2) / (lstMuestras.Items.Count - 1)
-    End Function
-
-    'Devuelve la varianza del estimador de la media: (N − n)·S²/(N·n)
-    Private Function varianzaMedia() As Double
-        Dim N As Double = CDbl(txtTamaPo.Text)
-        Dim n_muestra As Double = lstMuestras.Items.Count
-        Return ((N - n_muestra) * cuasivarianza()) / (N * n_muestra)
+        Return (cv - lstMuestras.Items.Count * media_muestral ^ 2) / (lstMuestras.Items.Count - 1)
     End Function
 
     Private Sub btAddMuestra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAddMuestra.Click
