@@ -25,16 +25,25 @@ Friend Module Ayuda
     Public Function Mensajes(ByVal accion As Action, Optional ByVal respuesta As DialogResult = DialogResult.OK) As List(Of String)
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-ES")
         Dim textos As New List(Of String)
+        ConReloj(accion, Sub(reloj)
+                             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                 Dim campo As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                 If campo IsNot Nothing AndAlso f.Visible Then
+                                     textos.Add(CStr(campo.GetValue(f)))
+                                     f.DialogResult = respuesta
+                                 End If
+                             Next
+                         End Sub)
+        Return textos
+    End Function
+
+    ''' <summary>
+    ''' Runs accion while a timer on this thread calls enCadaTick every 50 ms; it keeps ticking
+    ''' inside the modal loops that accion opens.
+    ''' </summary>
+    Private Sub ConReloj(ByVal accion As Action, ByVal enCadaTick As Action(Of System.Windows.Forms.Timer))
         Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       Dim campo As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       If campo IsNot Nothing AndAlso f.Visible Then
-                                           textos.Add(CStr(campo.GetValue(f)))
-                                           f.DialogResult = respuesta
-                                       End If
-                                   Next
-                               End Sub
+        AddHandler reloj.Tick, Sub() enCadaTick(reloj)
         reloj.Start()
         Try
             accion()
@@ -42,8 +51,7 @@ Friend Module Ayuda
             reloj.Stop()
             reloj.Dispose()
         End Try
-        Return textos
-    End Function
+    End Sub
 
     ''' <summary>Adds one row per value, with a second column when condiciones is given.</summary>
     Public Sub Llenar(ByVal lista As ListView, ByVal valores() As String, Optional ByVal condiciones() As String = Nothing)
@@ -56,8 +64,7 @@ Friend Module Ayuda
 
     ''' <summary>A click on a menu item as the user gives it: Mono's PerformClick skips the menu's ItemClicked.</summary>
     Public Sub Pulsar(ByVal elemento As ToolStripItem)
-        Dim metodo As MethodInfo = GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.NonPublic Or BindingFlags.Instance)
-        metodo.Invoke(elemento.Owner, New Object() {New ToolStripItemClickedEventArgs(elemento)})
+        Llamar(elemento.Owner, "OnItemClicked", New ToolStripItemClickedEventArgs(elemento))
     End Sub
 
     ''' <summary>
@@ -65,21 +72,13 @@ Friend Module Ayuda
     ''' open; usar ends by closing it.
     ''' </summary>
     Public Sub ConDialogo(Of T As Form)(ByVal abrir As Action, ByVal usar As Action(Of T))
-        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler reloj.Tick, Sub()
-                                   Dim d As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
-                                   If d IsNot Nothing Then
-                                       reloj.Stop()
-                                       usar(d)
-                                   End If
-                               End Sub
-        reloj.Start()
-        Try
-            abrir()
-        Finally
-            reloj.Stop()
-            reloj.Dispose()
-        End Try
+        ConReloj(abrir, Sub(reloj)
+                            Dim d As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                            If d IsNot Nothing Then
+                                reloj.Stop()
+                                usar(d)
+                            End If
+                        End Sub)
     End Sub
 
     ''' <summary>Opens a window from MenuElegirME as the user does, and returns it.</summary>
@@ -99,8 +98,7 @@ Friend Module Ayuda
 
     ''' <summary>A double click on a control, as the user gives it.</summary>
     Public Sub DobleClic(ByVal control As Control)
-        Dim metodo As MethodInfo = GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        metodo.Invoke(control, New Object() {EventArgs.Empty})
+        Llamar(control, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>The folder of the test workbooks, ending in its separator, as the imports pass it.</summary>
@@ -110,7 +108,7 @@ Friend Module Ayuda
         End Get
     End Property
 
-    ''' <summary>Calls a private method of the program, for the imports that start in a file dialog.</summary>
+    ''' <summary>Calls a method that is not public: an import of the program that starts in a file dialog, or a control's own event raiser.</summary>
     Public Sub Llamar(ByVal objeto As Object, ByVal metodo As String, ParamArray argumentos() As Object)
         objeto.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objeto, argumentos)
     End Sub
