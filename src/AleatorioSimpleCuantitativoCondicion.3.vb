@@ -604,7 +604,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
             ypos = ypos + 40
             Dim lineas As New List(Of String())
             lineas.Add(New String() {"", "N: " & txtTamaPo.Text, "n: " & txtTamaMu.Text, "Media muestral: " & txtMediaMuestral.Text, _
-                "Cuasivarianza: " & txtCuasiVarianza.Text, "Proporción: " & txtProporcion.Text, lbRegla.Text})
+                "Cuasivarianza: " & txtCuasiVarianza.Text, "Proporción: " & txtProporcion.Text, lbRegla.Text & " " & lbCondicionActual.Text})
             lineas.Add(New String() {"Estimadores", "Media: " & txtEstimadorMedia.Text, "Total: " & txtEstimadorTotal.Text, _
                 "Proporción: " & txtEstimadorProporcion.Text, "Total de la clase: " & txtEstimadorTotalClase.Text})
             lineas.Add(New String() {"Varianzas estimadas", "Media: " & txtVarianzaMedia.Text, "Total: " & txtVarianzaTotal.Text, _

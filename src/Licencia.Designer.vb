@@ -24,26 +24,16 @@ Partial Class Licencia
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Licencia))
-        Me.pbLicencia = New System.Windows.Forms.PictureBox()
         Me.lbLicencia = New System.Windows.Forms.Label()
         Me.btAceptar = New System.Windows.Forms.Button()
-        CType(Me.pbLicencia, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'pbLicencia
-        '
-        Me.pbLicencia.Image = My.Resources.Resources.licecia_nc_nd
-        Me.pbLicencia.Location = New System.Drawing.Point(12, 12)
-        Me.pbLicencia.Size = New System.Drawing.Size(88, 31)
-        Me.pbLicencia.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.pbLicencia.TabStop = False
-        Me.pbLicencia.Name = "pbLicencia"
         '
         'lbLicencia
         '
-        Me.lbLicencia.Location = New System.Drawing.Point(110, 12)
-        Me.lbLicencia.Size = New System.Drawing.Size(250, 60)
-        Me.lbLicencia.Text = "Este programa se distribuye bajo la licencia Creative Commons Reconocimiento - No Comercial - Sin Obra Derivada (by-nc-nd)."
+        Me.lbLicencia.Location = New System.Drawing.Point(12, 12)
+        Me.lbLicencia.Size = New System.Drawing.Size(346, 60)
+        Me.lbLicencia.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbLicencia.Text = "Muestreo Estadístico - versión " & version_actual_a_mostrar & vbCrLf & vbCrLf & "Todos los derechos reservados."
         Me.lbLicencia.Name = "lbLicencia"
         '
         'btAceptar
@@ -62,7 +52,6 @@ Partial Class Licencia
         Me.ClientSize = New System.Drawing.Size(370, 112)
         Me.Controls.Add(Me.btAceptar)
         Me.Controls.Add(Me.lbLicencia)
-        Me.Controls.Add(Me.pbLicencia)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -71,12 +60,10 @@ Partial Class Licencia
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Licencia"
         Me.Name = "Licencia"
-        CType(Me.pbLicencia, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents pbLicencia As System.Windows.Forms.PictureBox
     Friend WithEvents lbLicencia As System.Windows.Forms.Label
     Friend WithEvents btAceptar As System.Windows.Forms.Button
 End Class

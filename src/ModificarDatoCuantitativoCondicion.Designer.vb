@@ -64,6 +64,7 @@ Partial Class ModificarDatoCuantitativoCondicion
         '
         Me.rd0.AutoSize = True
         Me.rd0.Location = New System.Drawing.Point(30, 18)
+        Me.rd0.Size = New System.Drawing.Size(31, 17)
         Me.rd0.Text = "0"
         Me.rd0.UseVisualStyleBackColor = True
         Me.rd0.Name = "rd0"
@@ -72,6 +73,7 @@ Partial Class ModificarDatoCuantitativoCondicion
         '
         Me.rd1.AutoSize = True
         Me.rd1.Location = New System.Drawing.Point(100, 18)
+        Me.rd1.Size = New System.Drawing.Size(31, 17)
         Me.rd1.Text = "1"
         Me.rd1.UseVisualStyleBackColor = True
         Me.rd1.Name = "rd1"

@@ -1,6 +1,7 @@
 ''' <summary>
-''' Edits row posicion of ventana.lstMuestras: its value and, unless a condition rule is set, its
-''' 0/1 condition. The caller sets every public field and the boxes before showing it.
+''' Edits row posicion of ventana.lstMuestras: its value and its 0/1 condition, which the user
+''' chooses unless a condition rule is set; under a rule the mark follows the rule.
+''' The caller sets every public field and the boxes before showing it.
 ''' </summary>
 Public Class ModificarDatoCuantitativoCondicion
     Public ventana As AleatorioSimpleCuantitativoCondicion
@@ -9,7 +10,7 @@ Public Class ModificarDatoCuantitativoCondicion
 
     Private Sub ModificarDatoCuantitativoCondicion_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ErrorProvider1.SetError(txtMuestra, "")
-        ' While a rule sets the conditions, the 0/1 choice stays as it is.
+        ' While a rule sets the conditions, the user may not choose the 0/1 mark.
         gbCondicion.Enabled = modificar_condicion
         ActiveControl = txtMuestra
     End Sub
@@ -33,6 +34,16 @@ Public Class ModificarDatoCuantitativoCondicion
             Dim condicion As String = ventana.lstMuestras.Items(posicion).SubItems(1).Text
             If modificar_condicion Then
                 If rd1.Checked Then condicion = "1" Else condicion = "0"
+            Else
+                ' The mark that ConfigMuestASCuanCon gives a value added under the same rule.
+                Dim dato As Double = CDbl(txtMuestra.Text), limite As Double = ventana.condicionNumero
+                Select Case ventana.condicionSentido
+                    Case "Igual" : condicion = If(dato = limite, "1", "0")
+                    Case "Mayor" : condicion = If(dato > limite, "1", "0")
+                    Case "Mayor e igual" : condicion = If(dato >= limite, "1", "0")
+                    Case "Menor" : condicion = If(dato < limite, "1", "0")
+                    Case "Menor e igual" : condicion = If(dato <= limite, "1", "0")
+                End Select
             End If
             Dim lst As New ListViewItem(CStr(CDbl(txtMuestra.Text)))
             lst.SubItems.Add(condicion)

@@ -139,17 +139,5 @@ Public Class Cuantitativos
                 Assert.Equal("Mayor e igual que 5", c.lbCondicionActual.Text)
                 c.btAceptar.PerformClick()
             End Sub)
-
-        ' While a rule is set, the edit dialog changes the value and keeps the condition.
-        v.lstMuestras.Items(0).Selected = True
-        ConDialogo(Of ModificarDatoCuantitativoCondicion)(Sub() DobleClic(v.lstMuestras),
-            Sub(d)
-                Assert.False(d.modificar_condicion)
-                d.txtMuestra.Text = "9"
-                d.rd1.Checked = True
-                d.btGuardar.PerformClick()
-            End Sub)
-        Assert.Equal({"9", "0"}, {v.lstMuestras.Items(0).Text, v.lstMuestras.Items(0).SubItems(1).Text})
-        Assert.Equal("7", v.txtMediaMuestral.Text)
     End Sub
 End Class

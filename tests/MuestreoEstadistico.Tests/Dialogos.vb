@@ -42,6 +42,20 @@ Public Class Dialogos
         Assert.Equal({"6", "1"}, {v.lstMuestras.Items(1).Text, v.lstMuestras.Items(1).SubItems(1).Text})
         Assert.Equal({"4", "1"}, {v.txtMediaMuestral.Text, v.txtProporcion.Text})
 
+        ' Under the panel's rule the user may not choose the mark, and it follows the rule.
+        v.lstMuestras.Items.Clear()
+        Llenar(v.lstMuestras, {"3", "7,5", "12", "20", "30"}, {"1", "1", "1", "0", "0"})
+        v.condicionSiNo = True : v.condicionSentido = "Menor e igual" : v.condicionNumero = 12
+        v.lstMuestras.Items(1).Selected = True
+        ConDialogo(Of ModificarDatoCuantitativoCondicion)(Sub() DobleClic(v.lstMuestras),
+            Sub(d)
+                Assert.False(d.gbCondicion.Enabled)
+                d.txtMuestra.Text = "25"
+                d.btGuardar.PerformClick()
+            End Sub)
+        Assert.Equal({"25", "0"}, {v.lstMuestras.Items(1).Text, v.lstMuestras.Items(1).SubItems(1).Text})
+        Assert.Equal("0,4", v.txtProporcion.Text)
+
         Dim m = Ventanas.ModificarDatoCuantitativoCondicion
         m.ventana = v
         m.posicion = 0
@@ -49,7 +63,7 @@ Public Class Dialogos
         m.txtMuestra.Text = "dos"
         m.btGuardar.PerformClick()
         Assert.Equal("Error: Dato incorrecto", m.ErrorProvider1.GetError(m.txtMuestra))
-        Assert.Equal("2", v.lstMuestras.Items(0).Text)
+        Assert.Equal("3", v.lstMuestras.Items(0).Text)
         m.Close()
     End Sub
 End Class
