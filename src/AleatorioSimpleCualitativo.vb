@@ -388,7 +388,12 @@ Public Class AleatorioSimpleCualitativo
 
         Dim nuevo_item As ListViewItem
 
-        xlApp.Workbooks.Open(FileName:=direccion + archivo)
+        Try
+            xlApp.Workbooks.Open(FileName:=direccion + archivo)
+        Catch ex As Exception
+            xlApp.Quit()
+            Throw
+        End Try
         ' Excel looks up an open workbook by file name alone, which is why the caller splits the
         ' path from the name.
         xlApp.Workbooks(archivo).activate()
@@ -427,6 +432,7 @@ Public Class AleatorioSimpleCualitativo
         Try
             xlApp.Workbooks.close
             'Soltamos la aplicación de la memoria
+            xlApp.Quit()
             xlApp = Nothing
         Catch ex As Exception
         End Try
@@ -571,6 +577,7 @@ Public Class AleatorioSimpleCualitativo
                             nuevo_item = GenerarMuestra.lstMuestra1.Items.Item(muy).Clone
                             lstMuestras.Items.Add(nuevo_item)
                         Next
+                        realizar_calculos()
                     End If
                 End If
             End If

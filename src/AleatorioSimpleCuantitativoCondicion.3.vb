@@ -46,7 +46,12 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         objetoExcel = CreateObject("Excel.Application")
         ' direccion must end with a folder separator, and archivo must be the bare file name, because it
         ' also indexes Workbooks below.
-        objetoExcel.Workbooks.Open(FileName:=direccion + archivo)
+        Try
+            objetoExcel.Workbooks.Open(FileName:=direccion + archivo)
+        Catch ex As Exception
+            objetoExcel.Quit()
+            Throw
+        End Try
 
         'Necesario para ver las hojas a nivel de sistema
         objetoExcel.Workbooks(archivo).activate()
@@ -112,6 +117,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         Try
             ' Errors while closing are ignored so the recalculation below still runs.
             objetoExcel.Workbooks.close()
+            objetoExcel.Quit()
             objetoExcel = Nothing
         Catch ex As Exception
         End Try
@@ -132,7 +138,12 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         Dim objetoExcel As Object
 
         objetoExcel = CreateObject("Excel.Application")
-        objetoExcel.Workbooks.Open(FileName:=direccion + archivo)
+        Try
+            objetoExcel.Workbooks.Open(FileName:=direccion + archivo)
+        Catch ex As Exception
+            objetoExcel.Quit()
+            Throw
+        End Try
 
         'Necesario para ver las hojas a nivel de sistema
         objetoExcel.Workbooks(archivo).activate()
@@ -207,6 +218,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         Loop
         Try
             objetoExcel.Workbooks.close()
+            objetoExcel.Quit()
             objetoExcel = Nothing
         Catch ex As Exception
         End Try
@@ -437,6 +449,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                             elemento.SubItems.Add("")
                             lstMuestras.Items.Add(elemento)
                         Next
+                        realizar_calculos()
                     End If
 
 

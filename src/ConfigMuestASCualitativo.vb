@@ -225,7 +225,12 @@ Public Class ConfigMuestASCualitativo
         negativo = -1
         Dim newExcel As Object = CreateObject("Excel.Application")
 
-        newExcel.Workbooks.Open(FileName:=direccion & archivo)
+        Try
+            newExcel.Workbooks.Open(FileName:=direccion & archivo)
+        Catch ex As Exception
+            newExcel.Quit()
+            Throw
+        End Try
 
         ' The workbook is looked up by file name alone, so archivo must be the bare name without
         ' folder.
@@ -255,8 +260,9 @@ Public Class ConfigMuestASCualitativo
         End While
 
         Try
-            ' This closes every workbook open in this Excel instance.
+            ' This closes every workbook open in this Excel instance, and Quit ends it.
             newExcel.Workbooks.close()
+            newExcel.Quit()
             newExcel = Nothing
         Catch ex As Exception
 

@@ -238,7 +238,7 @@ Public Class ConfigMuestASCuanCon
                             Dim i As Integer
                             For i = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
                                 ' Only the first column of the generated sample is copied. Marks
-                                ' start empty and are then computed from the current condition.
+                                ' start empty and are then computed from the condition, if one is set.
                                 Dim item2 As New ListViewItem(GenerarMuestra.lstMuestra1.Items.Item(i).SubItems.Item(0).Text.Clone().ToString)
                                 item2.SubItems.Add("")
                                 ventana.lstMuestras.Items.Add(item2)
@@ -246,7 +246,7 @@ Public Class ConfigMuestASCuanCon
                         Else
                             MsgBox("Asegúrate de que la muestra generada 1 tiene datos.", MsgBoxStyle.Information, "Información")
                         End If
-                        establecerCondicion(condicionSentido, condicionNumero)
+                        If condicionSiNo Then establecerCondicion(condicionSentido, condicionNumero)
                         MsgBox("Se ha terminado de importar la muestra.", MsgBoxStyle.Information, "Información")
                     End If
 
@@ -384,10 +384,15 @@ Public Class ConfigMuestASCuanCon
         Dim appexcel As Object
 
         ' Excel is driven through late-bound COM, so it must be installed. A failure to open the
-        ' workbook propagates to the catch in btImportarExcel_Click. Workbooks(archivo) finds the
-        ' opened book by its file name.
+        ' workbook ends Excel and propagates to the catch in btImportarExcel_Click.
+        ' Workbooks(archivo) finds the opened book by its file name.
         appexcel = CreateObject("Excel.Application")
-        appexcel.Workbooks.Open(direccion & archivo)
+        Try
+            appexcel.Workbooks.Open(direccion & archivo)
+        Catch ex As Exception
+            appexcel.Quit()
+            Throw
+        End Try
         appexcel.Workbooks(archivo).activate()
 
         ' Data start on row 2, so row 1 is taken as a header. The loop ends at the first blank
@@ -444,6 +449,7 @@ Public Class ConfigMuestASCuanCon
         ' Errors while closing are ignored so the rows already read are kept.
         Try
             appexcel.Workbooks.close()
+            appexcel.Quit()
             appexcel = Nothing
         Catch ex As Exception
 
@@ -480,7 +486,12 @@ Public Class ConfigMuestASCuanCon
 
         ' Same Excel handling as leerExcelMuestraX.
         appexcel = CreateObject("Excel.Application")
-        appexcel.Workbooks.Open(direccion & archivo)
+        Try
+            appexcel.Workbooks.Open(direccion & archivo)
+        Catch ex As Exception
+            appexcel.Quit()
+            Throw
+        End Try
         appexcel.Workbooks(archivo).activate()
 
         While Not (salir)
@@ -533,6 +544,7 @@ Public Class ConfigMuestASCuanCon
 
         Try
             appexcel.Workbooks.close()
+            appexcel.Quit()
             appexcel = Nothing
         Catch ex As Exception
 

@@ -269,7 +269,12 @@ Public Class ConfigMuestASCuanNoCon
         Dim excel As Object
         excel = CreateObject("Excel.Application")
 
-        excel.Workbooks.Open(FileName:=direccion & archivo)
+        Try
+            excel.Workbooks.Open(FileName:=direccion & archivo)
+        Catch ex As Exception
+            excel.Quit()
+            Throw
+        End Try
 
         ' Workbooks is indexed by file name alone, which is why archivo holds the name without the
         ' folder.
@@ -300,6 +305,7 @@ Public Class ConfigMuestASCuanNoCon
         ' Errors while closing are ignored, so the caller still reports that the import finished.
         Try
             excel.Workbooks.close()
+            excel.Quit()
             excel = Nothing
         Catch ex As Exception
 

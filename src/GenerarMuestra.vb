@@ -256,14 +256,14 @@ Public Class GenerarMuestra
     End Function
 
     ''' <summary>
-    ''' Returns a whole number from Minimo to Maximo. Rnd() lies in [0, 1), so the product runs from
-    ''' Maximo down to just above Minimo, and CLng rounds to the nearest whole number, which lets
-    ''' Minimo be reached. With Minimo 0 and Maximo 4, Rnd() = 0 gives 4 and Rnd() = 0.9 gives 0.4,
-    ''' which rounds to 0. Randomize reseeds from the system timer on every call.
+    ''' Returns a whole number from Minimo to Maximo, each with the same chance. Rnd() lies in
+    ''' [0, 1), so the product lies in [0, Maximo - Minimo + 1) and Int cuts it to one of the
+    ''' Maximo - Minimo + 1 whole numbers. With Minimo 0 and Maximo 4, Rnd() = 0 gives 0 and
+    ''' Rnd() = 0.9 gives 4. Randomize reseeds from the system timer on every call.
     ''' </summary>
     Private Function aleatorio(ByVal Minimo As Long, ByVal Maximo As Long) As Long
         Randomize()
-        aleatorio = CLng(((Minimo - Maximo) * Rnd() + Maximo))
+        aleatorio = CLng(Int((Maximo - Minimo + 1) * Rnd()) + Minimo)
     End Function
 
     ''' <summary>
@@ -683,9 +683,14 @@ Public Class GenerarMuestra
 
         Dim xlApp, xlLibro As Object
         xlApp = CreateObject("Excel.Application") ' Creamos el objeto con la referencia a Excel
-        ' If the file cannot be opened, the exception reaches btImportarPoblacion_Click and
-        ' nothing is added.
-        xlApp.Workbooks.Open(FileName:=direccion & archivo)  ' Abrimos el libro
+        ' If the file cannot be opened, Excel is told to quit and the exception reaches
+        ' btImportarPoblacion_Click; nothing is added.
+        Try
+            xlApp.Workbooks.Open(FileName:=direccion & archivo)  ' Abrimos el libro
+        Catch ex As Exception
+            xlApp.Quit()
+            Throw
+        End Try
         ' Workbooks is indexed by the bare file name, which is why the folder and the name are
         ' passed separately.
         xlLibro = xlApp.Workbooks(archivo)
@@ -715,10 +720,11 @@ Public Class GenerarMuestra
             End Try
         End While
 
-        ' Workbooks.close closes every workbook open in this Excel instance. Errors while closing
-        ' are ignored, and the values already read stay in lstPoblacion.
+        ' Workbooks.close closes every workbook open in this Excel instance, and Quit ends it.
+        ' Errors while closing are ignored, and the values already read stay in lstPoblacion.
         Try
             xlApp.Workbooks.close
+            xlApp.Quit()
             xlApp = Nothing
         Catch ex As Exception
         End Try

@@ -101,13 +101,13 @@ Public Class Login
         escanear_fichero = False
         fichero = ""
         If My.Application.CommandLineArgs.Count > 0 Then
-            If System.IO.File.Exists(My.Application.CommandLineArgs.Item(0).ToString) And My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 4, 4) = ".xls" Then
+            If System.IO.File.Exists(My.Application.CommandLineArgs.Item(0).ToString) AndAlso My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 4, 4) = ".xls" Then
                 escanear_fichero = True
                 fichero = My.Application.CommandLineArgs.Item(0).ToString
-            ElseIf System.IO.File.Exists(My.Application.CommandLineArgs.Item(0).ToString) And My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 5, 5) = ".xlsx" Then
+            ElseIf System.IO.File.Exists(My.Application.CommandLineArgs.Item(0).ToString) AndAlso My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 5, 5) = ".xlsx" Then
                 escanear_fichero = True
                 fichero = My.Application.CommandLineArgs.Item(0).ToString
-            ElseIf System.IO.File.Exists(My.Application.CommandLineArgs.Item(0).ToString) And (My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 4, 4) <> ".xls" Or My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 5, 5) <> ".xlsx") Then
+            ElseIf System.IO.File.Exists(My.Application.CommandLineArgs.Item(0).ToString) AndAlso (My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 4, 4) <> ".xls" OrElse My.Application.CommandLineArgs.Item(0).ToString.Substring(My.Application.CommandLineArgs.Item(0).ToString.Length - 5, 5) <> ".xlsx") Then
                 MsgBox("El formato del fichero no es compatible con el programa.", MsgBoxStyle.Information, "Información")
             End If
 
@@ -173,6 +173,8 @@ Public Class Login
                     MsgBox("Compruebe que el usuario y la contraseña no estén vacíos.", MsgBoxStyle.Information, "Información")
                 End If
             Catch ex As Exception
+                pnCargando.Visible = False
+                pnPrincipal.Visible = True
                 MsgBox("Atención: Se ha producido un error al intentar loguearse. Vuelve a intentarlo más tarde.", MsgBoxStyle.Information, "Información")
 
             End Try

@@ -104,6 +104,7 @@ Public Class Principal
                 MsgBox("Apertura terminada.", MsgBoxStyle.OkOnly, "Información")
             End If
         Catch ex As Exception
+            GenerarMuestra.Cursor = Cursors.Default
             MsgBox("Se ha producido un error al escanear el fichero.", MsgBoxStyle.Information, "Información")
         End Try
     End Sub

@@ -1,6 +1,6 @@
 ' Stand-in for Excel.Application, which can't be had here. It holds just the members that the
 ' program calls late-bound (Workbooks.Open, Workbooks(name).activate, Range(cell).Value,
-' Workbooks.close) and reads real .xls and .xlsx files through ExcelDataReader.
+' Workbooks.close, Quit) and reads real .xls and .xlsx files through ExcelDataReader.
 Imports System.IO
 Imports System.Runtime.InteropServices
 Imports ExcelDataReader
@@ -19,6 +19,11 @@ Public Class ExcelApplication
         Next
         Return New CeldaExcel(LibroActivo.Valor(CInt(celda.Substring(letras.Length)) - 1, columna - 1))
     End Function
+
+    ''' <summary>Ends the application: every workbook it holds is closed.</summary>
+    Public Sub Quit()
+        Workbooks.Close()
+    End Sub
 End Class
 
 Public Class LibrosExcel

@@ -108,7 +108,7 @@ Friend Module Ayuda
         End Get
     End Property
 
-    ''' <summary>Calls a method that is not public: an import of the program that starts in a file dialog, or a control's own event raiser.</summary>
+    ''' <summary>Calls a method that is not public: an import of the program that starts in a file dialog, a hidden button's handler, or a control's own event raiser.</summary>
     Public Sub Llamar(ByVal objeto As Object, ByVal metodo As String, ParamArray argumentos() As Object)
         objeto.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objeto, argumentos)
     End Sub

@@ -116,7 +116,19 @@ Public Class Cuantitativos
     <Fact>
     Public Sub ConCondicion_la_condicion_del_panel_llega_a_la_ventana()
         Dim v = VentanaConCondicion()
-        Llenar(v.lstMuestras, {"3", "5", "7"}, {"", "", ""})
+        ' The generated sample comes in with empty marks while no condition is set.
+        Dim g = Ventanas.GenerarMuestra
+        g.Show()
+        Llenar(g.lstMuestra1, {"3", "5", "7"})
+        ConDialogo(Of ConfigMuestASCuanCon)(Sub() v.btConfiguracionMuestras.PerformClick(),
+            Sub(c)
+                c.rdIntroducirGenerada.Checked = True
+                Assert.Equal({"Se ha terminado de importar la muestra."}, Mensajes(Sub() c.btImportarGenerada.PerformClick()))
+                c.btAceptar.PerformClick()
+            End Sub)
+        g.Close()
+        Assert.Equal({"", "", ""}, Columna(v.lstMuestras, 1))
+
         ConDialogo(Of ConfigMuestASCuanCon)(Sub() v.btConfiguracionMuestras.PerformClick(),
             Sub(c)
                 c.contenedorPaginas.SelectedTab = c.TabPage3

@@ -42,6 +42,15 @@ Public Class PrimerosTrabajos
         Assert.Equal("Error: Introducir dato", v.ErrorProvider1.GetError(v.txtTamaPo))
         Assert.Equal("5", v.txtTamaMu.Text)
         Assert.Equal("0,75", v.txtProporcion.Text)
+
+        ' The sample generated in GenerarMuestra replaces the list, and the figures follow it.
+        v.txtTamaPo.Text = "1000"
+        Dim g = Ventanas.GenerarMuestra
+        g.Show()
+        Llenar(g.lstMuestra1, {"1", "0", "0"})
+        Mensajes(Sub() Llamar(v, "btImportarMuestraGenerada_Click", Nothing, EventArgs.Empty), DialogResult.Yes)
+        g.Close()
+        Assert.Equal({"3", "0,3333"}, {v.txtTamaMu.Text, v.txtProporcion.Text})
         v.Close()
     End Sub
 
@@ -76,6 +85,13 @@ Public Class PrimerosTrabajos
         Assert.Empty(textos)
         Assert.Equal("La muestra tiene que ser menor a la población", g.ErrorProvider1.GetError(g.txtTamaMuestra1))
         Assert.Equal(0, g.lstMuestra1.Items.Count)
+
+        ' Every index of a population of three is drawn about as often as the others.
+        Dim veces(2) As Integer
+        For i As Integer = 1 To 3000
+            veces(CInt(GetType(GenerarMuestra).GetMethod("aleatorio", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {0L, 2L}))) += 1
+        Next
+        Assert.All(veces, Sub(n) Assert.InRange(n, 850, 1150))
         g.Close()
     End Sub
 
