@@ -388,12 +388,7 @@ Public Class AleatorioSimpleCualitativo
 
         Dim nuevo_item As ListViewItem
 
-        Try
-            xlApp.Workbooks.Open(FileName:=direccion + archivo)
-        Catch ex As Exception
-            xlApp.Quit()
-            Throw
-        End Try
+        abrir_libro(xlApp, direccion + archivo)
         ' Excel looks up an open workbook by file name alone, which is why the caller splits the
         ' path from the name.
         xlApp.Workbooks(archivo).activate()

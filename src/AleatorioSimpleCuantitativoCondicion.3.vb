@@ -46,12 +46,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         objetoExcel = CreateObject("Excel.Application")
         ' direccion must end with a folder separator, and archivo must be the bare file name, because it
         ' also indexes Workbooks below.
-        Try
-            objetoExcel.Workbooks.Open(FileName:=direccion + archivo)
-        Catch ex As Exception
-            objetoExcel.Quit()
-            Throw
-        End Try
+        abrir_libro(objetoExcel, direccion + archivo)
 
         'Necesario para ver las hojas a nivel de sistema
         objetoExcel.Workbooks(archivo).activate()
@@ -138,12 +133,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         Dim objetoExcel As Object
 
         objetoExcel = CreateObject("Excel.Application")
-        Try
-            objetoExcel.Workbooks.Open(FileName:=direccion + archivo)
-        Catch ex As Exception
-            objetoExcel.Quit()
-            Throw
-        End Try
+        abrir_libro(objetoExcel, direccion + archivo)
 
         'Necesario para ver las hojas a nivel de sistema
         objetoExcel.Workbooks(archivo).activate()

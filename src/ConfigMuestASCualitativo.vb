@@ -225,12 +225,7 @@ Public Class ConfigMuestASCualitativo
         negativo = -1
         Dim newExcel As Object = CreateObject("Excel.Application")
 
-        Try
-            newExcel.Workbooks.Open(FileName:=direccion & archivo)
-        Catch ex As Exception
-            newExcel.Quit()
-            Throw
-        End Try
+        abrir_libro(newExcel, direccion & archivo)
 
         ' The workbook is looked up by file name alone, so archivo must be the bare name without
         ' folder.

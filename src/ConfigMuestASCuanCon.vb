@@ -387,12 +387,7 @@ Public Class ConfigMuestASCuanCon
         ' workbook ends Excel and propagates to the catch in btImportarExcel_Click.
         ' Workbooks(archivo) finds the opened book by its file name.
         appexcel = CreateObject("Excel.Application")
-        Try
-            appexcel.Workbooks.Open(direccion & archivo)
-        Catch ex As Exception
-            appexcel.Quit()
-            Throw
-        End Try
+        abrir_libro(appexcel, direccion & archivo)
         appexcel.Workbooks(archivo).activate()
 
         ' Data start on row 2, so row 1 is taken as a header. The loop ends at the first blank
@@ -486,12 +481,7 @@ Public Class ConfigMuestASCuanCon
 
         ' Same Excel handling as leerExcelMuestraX.
         appexcel = CreateObject("Excel.Application")
-        Try
-            appexcel.Workbooks.Open(direccion & archivo)
-        Catch ex As Exception
-            appexcel.Quit()
-            Throw
-        End Try
+        abrir_libro(appexcel, direccion & archivo)
         appexcel.Workbooks(archivo).activate()
 
         While Not (salir)

@@ -269,12 +269,7 @@ Public Class ConfigMuestASCuanNoCon
         Dim excel As Object
         excel = CreateObject("Excel.Application")
 
-        Try
-            excel.Workbooks.Open(FileName:=direccion & archivo)
-        Catch ex As Exception
-            excel.Quit()
-            Throw
-        End Try
+        abrir_libro(excel, direccion & archivo)
 
         ' Workbooks is indexed by file name alone, which is why archivo holds the name without the
         ' folder.

@@ -685,12 +685,7 @@ Public Class GenerarMuestra
         xlApp = CreateObject("Excel.Application") ' Creamos el objeto con la referencia a Excel
         ' If the file cannot be opened, Excel is told to quit and the exception reaches
         ' btImportarPoblacion_Click; nothing is added.
-        Try
-            xlApp.Workbooks.Open(FileName:=direccion & archivo)  ' Abrimos el libro
-        Catch ex As Exception
-            xlApp.Quit()
-            Throw
-        End Try
+        abrir_libro(xlApp, direccion & archivo)  ' Abrimos el libro
         ' Workbooks is indexed by the bare file name, which is why the folder and the name are
         ' passed separately.
         xlLibro = xlApp.Workbooks(archivo)
