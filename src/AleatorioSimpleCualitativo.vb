@@ -371,12 +371,11 @@ Public Class AleatorioSimpleCualitativo
 
         Dim Fila As Integer
         Dim celda As Double
-        Dim colores_segmento As Double
 
         Dim xlApp As Object
 
 
-        Dim continuar As Boolean = False
+        Dim fin As Boolean = False
 
         Fila = 1
         celda = -1
@@ -394,7 +393,7 @@ Public Class AleatorioSimpleCualitativo
         xlApp.Workbooks(archivo).activate()
 
 
-        While continuar = False
+        While fin = False
 
             Try
 
@@ -404,7 +403,7 @@ Public Class AleatorioSimpleCualitativo
                 ' Rows read before the stop stay in the list, and rows are appended to the current
                 ' sample, not replacing it.
                 If (xlApp.Range("a" & CStr(Fila)).Value().ToString.Trim = "") Then
-                    continuar = True
+                    fin = True
                 Else
                     'Cojemos el valor de la celda en la hoja
                     celda = xlApp.Range("a" & CStr(Fila)).Value
@@ -417,8 +416,7 @@ Public Class AleatorioSimpleCualitativo
 
                 Fila = Fila + 1
             Catch ex As Exception
-                colores_segmento = 0
-                continuar = True
+                fin = True
             End Try
 
         End While
@@ -513,7 +511,6 @@ Public Class AleatorioSimpleCualitativo
         End Try
     End Sub
     Private Sub menuAlpha_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles menuAlpha.ItemClicked
-        Dim item_clickado As Integer = -1
         Try
             Dim Alpha As String = ""
             Dim Z As Double = 0
@@ -563,13 +560,13 @@ Public Class AleatorioSimpleCualitativo
                         End If
                     End If
                     If realizar_importacion = True Then
-                        Dim muy As Integer
+                        Dim i As Integer
                         Dim nuevo_item As ListViewItem
-                        For muy = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
+                        For i = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
                             nuevo_item = New ListViewItem
                             ' A ListViewItem can belong to only one ListView, so each row is
                             ' cloned rather than moved from GenerarMuestra's list.
-                            nuevo_item = GenerarMuestra.lstMuestra1.Items.Item(muy).Clone
+                            nuevo_item = GenerarMuestra.lstMuestra1.Items.Item(i).Clone
                             lstMuestras.Items.Add(nuevo_item)
                         Next
                         realizar_calculos()
@@ -589,10 +586,8 @@ Public Class AleatorioSimpleCualitativo
         End Try
     End Sub
     Private Sub menuAlphaTche_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles menuAlphaTche.ItemClicked
-        Dim item_clickado As Integer = -1
         Try
             Dim Alpha As String = ""
-            Dim Z As Double = 0
             Alpha = e.ClickedItem.Text
             If Alpha.Contains("0,90") = True Then
                 txtAlphaTche.Text = 0.9
@@ -740,14 +735,8 @@ Public Class AleatorioSimpleCualitativo
         Try
             Dim FontEstandar As New Font("Arial", 9.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             Dim FontSubrayado As New Font("Arial", 9.75, FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
-            Dim FontNegrita As New Font("Arial", 9.75, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
             Dim FontNSubrayado As New Font("Arial", 9.75, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
-            Dim FontItalic As New Font("Arial", 8.75, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
             Dim FontPie As New Font("Arial", 6.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-            Dim YLinePos As Single = e.MarginBounds.Top
-            Dim XLinePos As Single = e.MarginBounds.Left
-            Dim LineHeight As Single = FontEstandar.GetHeight(e.Graphics)
-            YLinePos = YLinePos + New Font("Arial", 20, FontStyle.Bold).GetHeight(e.Graphics)
             ' Drawing uses fixed positions in the printer's default unit of 1/100 inch, 20 units
             ' per line. Nothing sets HasMorePages, so everything has to fit on one page.
             Dim ypos As Integer = 40

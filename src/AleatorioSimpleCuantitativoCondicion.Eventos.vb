@@ -21,25 +21,13 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     Dim path_fichero As String
 
     Private Sub leerExcel(ByVal direccion As String, ByVal archivo As String)
-        Dim lista = 0.0
         Dim fin_fichero As Boolean = False
         Dim x As Integer = 1
-        Dim y As Integer = 0
 
-        Dim media_1, varianza_1, desv_tipica_1 As Double
-
-        media_1 = -1 : varianza_1 = -1 : desv_tipica_1 = -1
-        Dim continuar1 As Boolean = False
-        Dim continuar2 As Boolean = False
         Dim indice1 As Integer = -1
-        Dim indice2 As Integer = -1
         Dim dato1, dato2 As Double
         dato1 = -1 : dato2 = -1
-        Dim fin_fila1, fin_fila2 As Boolean
-        fin_fila1 = False : fin_fila2 = False
         Dim muestraa, muestrab As Double
-        Dim vacio As Object
-        vacio = False
 
         Dim objetoExcel As Object
 
@@ -62,13 +50,10 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                 dato1 = objetoExcel.Range("a" & x).Value
 
                 Dim i As Integer = 0
-                Dim ii As Integer = 0
 
                 Dim cambiar_item As Boolean = False
-                ' The upper bound is worked out once on entry, while cambiar_item is still False,
-                ' so it equals Count - 1 and every row is visited. The cambiar_item test inside
-                ' keeps only the first matching row.
-                For i = 0 To lstMuestras.Items.Count - 1 Or cambiar_item = True
+                ' Every row is visited; the cambiar_item test inside keeps only the first matching row.
+                For i = 0 To lstMuestras.Items.Count - 1
                     ' A row qualifies when it has a condition but no value, so an imported value
                     ' fills the earliest such gap before any new row is added. With an empty list
                     ' the loop does not run and the value is appended.
@@ -80,7 +65,6 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
 
                         cambiar_item = True
                     End If
-                    ii += 1
                 Next
 
                 muestraa = dato1 : muestrab = dato2
@@ -100,13 +84,11 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
             Catch ex As Exception
                 ' Any failure ends the import, including an empty cell or text that cannot become
                 ' a Double. Rows already added are kept.
-                lista = 0
                 fin_fichero = True
             End Try
 
 
             x += 1
-            y += 1
         Loop
 
         Try
@@ -123,12 +105,8 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     End Sub
 
     Private Sub leerExcelCondicion(ByVal direccion As String, ByVal archivo As String)
-        Dim lista = 0.0
         Dim fin_fichero As Boolean = False
         Dim x As Integer = 1
-        Dim y As Integer = 0
-
-        Dim media_1, varianza_1, desv_tipica_1 As Double
 
         Dim objetoExcel As Object
 
@@ -138,11 +116,6 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         'Necesario para ver las hojas a nivel de sistema
         objetoExcel.Workbooks(archivo).activate()
 
-        media_1 = -1 : varianza_1 = -1 : desv_tipica_1 = -1
-
-        Dim continuar1 As Boolean = False
-        Dim continuar2 As Boolean = False
-
         Dim indice2 As Integer = -1
 
         Dim dato1, dato2 As Double
@@ -150,12 +123,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         dato1 = -1
         dato2 = -1
 
-        Dim fin_fila1, fin_fila2 As Boolean
-        fin_fila1 = False : fin_fila2 = False
         Dim muestraa, muestrab As Double
-
-        Dim vacio As Object
-        vacio = False
 
 
         Do Until fin_fichero = True
@@ -167,10 +135,9 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
 
                 dato1 = objetoExcel.Range("a" & x).Value
                 Dim i As Integer = 0
-                Dim ii As Integer = 0
 
                 Dim cambiar_item As Boolean = False
-                For i = 0 To lstMuestras.Items.Count - 1 Or cambiar_item = True
+                For i = 0 To lstMuestras.Items.Count - 1
                     ' A row with a value but no condition takes the imported condition. Only the
                     ' first such row is used.
                     If lstMuestras.Items(i).SubItems(0).Text <> "" And _
@@ -181,7 +148,6 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                         dato2 = lstMuestras.Items(i).SubItems(0).Text
                         cambiar_item = True
                     End If
-                    ii += 1
                 Next
 
                 ' Column A holds the condition here, so it goes to the second column while the
@@ -199,12 +165,10 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                     lstMuestras.Items.Add(elemento)
                 End If
             Catch ex As Exception
-                lista = 0
                 fin_fichero = True
             End Try
 
             x += 1
-            y += 1
         Loop
         Try
             objetoExcel.Workbooks.close()
@@ -330,7 +294,6 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     End Sub
 
     Private Sub menuAlpha_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles menuAlpha.ItemClicked
-        Dim indice As Integer = -1
         Try
             Dim itemSeleccionado As String = ""
             Dim Zalfa As Double = 0.0
@@ -435,7 +398,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                         For ii = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
                             ' Only the value column is copied, and the condition column starts
                             ' empty.
-                            Dim elemento As New ListViewItem(GenerarMuestra.lstMuestra1.Items(ii).SubItems(0).Text.Clone.ToString)
+                            Dim elemento As New ListViewItem(GenerarMuestra.lstMuestra1.Items(ii).SubItems(0).Text)
                             elemento.SubItems.Add("")
                             lstMuestras.Items.Add(elemento)
                         Next
@@ -460,10 +423,8 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     End Sub
 
     Private Sub menuAlphaTche_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles menuAlphaTche.ItemClicked
-        Dim indice As Integer = -1
         Try
             Dim itemSeleccionado As String = ""
-            Dim alphatche As Double = 0.0
             itemSeleccionado = e.ClickedItem.Text
             If itemSeleccionado.Contains("0,90") Then
                 txtAlphaTche.Text = 0.9

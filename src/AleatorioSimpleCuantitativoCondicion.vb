@@ -143,7 +143,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
     ''' </summary>
     Public Function validez_condicion() As Boolean
         Dim temp As Double
-        Dim resultado As Object = True
+        Dim resultado As Boolean = True
         ' The loop does not stop at the first bad row. Every row is still tried.
         For i As Integer = 0 To lstMuestras.Items.Count - 1
             Try
@@ -153,7 +153,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                 resultado = False
             End Try
         Next
-        Return CBool(resultado)
+        Return resultado
     End Function
 
 End Class

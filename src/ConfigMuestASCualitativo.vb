@@ -55,7 +55,7 @@ Public Class ConfigMuestASCualitativo
                             Dim contador As Integer
                             For contador = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
                                 ' Only the first column's text of each generated row is copied.
-                                Dim lstItem As New ListViewItem(GenerarMuestra.lstMuestra1.Items.Item(contador).SubItems.Item(0).Text.Clone.ToString)
+                                Dim lstItem As New ListViewItem(GenerarMuestra.lstMuestra1.Items.Item(contador).SubItems.Item(0).Text)
                                 ventana.lstMuestras.Items.Add(lstItem)
                             Next
                         Else
@@ -220,9 +220,9 @@ Public Class ConfigMuestASCualitativo
     End Sub
 
     Private Sub leerExcelCondicionMuestraX(ByVal direccion As String, ByVal archivo As String)
-        Dim valores, negativo As Double
+        Dim valor As Double
         Dim pos As Integer = 1, fin As Boolean = False
-        negativo = -1
+        valor = -1
         Dim newExcel As Object = CreateObject("Excel.Application")
 
         abrir_libro(newExcel, direccion & archivo)
@@ -242,14 +242,13 @@ Public Class ConfigMuestASCualitativo
 
                     ' The cell goes through a Double, so list entries use CStr's current-culture
                     ' number format, not the cell's text.
-                    negativo = newExcel.Range("a" & pos).Value
-                    Dim lstItem As New ListViewItem(CStr(negativo))
+                    valor = newExcel.Range("a" & pos).Value
+                    Dim lstItem As New ListViewItem(CStr(valor))
                     ventana.lstMuestras.Items.Add(lstItem)
                 End If
                 pos = pos + 1
 
             Catch ex As Exception
-                valores = 0
                 fin = True
             End Try
         End While
@@ -270,11 +269,11 @@ Public Class ConfigMuestASCualitativo
         Try
             If rdMuestraX.Checked Then
                 Dim lstItem As ListViewItem
-                Dim negativo As Double = 0
+                Dim valor As Double = 0
                 ' The chosen "0" or "1" is converted to Double and back to text, matching the
                 ' format used by the Excel import.
-                negativo = cbNumeroCualitativo.Items.Item(cbNumeroCualitativo.SelectedIndex).ToString
-                lstItem = New ListViewItem(CStr(negativo))
+                valor = cbNumeroCualitativo.Items.Item(cbNumeroCualitativo.SelectedIndex).ToString
+                lstItem = New ListViewItem(CStr(valor))
                 ventana.lstMuestras.Items.Add(lstItem)
             End If
         Catch ex As Exception

@@ -219,7 +219,6 @@ Public Class ConfigMuestASCuanCon
                 If GenerarMuestra.lstMuestra1.Items.Count > 0 Then
                     Dim respuestaInsertar As Integer
                     Dim existeM1Lista2 As Boolean = True
-                    Dim existeM2Lista2 As Boolean = True
 
                     ' Replacing the list needs confirmation only when it has rows. A No leaves
                     ' everything as it was and imports nothing.
@@ -239,7 +238,7 @@ Public Class ConfigMuestASCuanCon
                             For i = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
                                 ' Only the first column of the generated sample is copied. Marks
                                 ' start empty and are then computed from the condition, if one is set.
-                                Dim item2 As New ListViewItem(GenerarMuestra.lstMuestra1.Items.Item(i).SubItems.Item(0).Text.Clone().ToString)
+                                Dim item2 As New ListViewItem(GenerarMuestra.lstMuestra1.Items.Item(i).SubItems.Item(0).Text)
                                 item2.SubItems.Add("")
                                 ventana.lstMuestras.Items.Add(item2)
                             Next i
@@ -363,23 +362,13 @@ Public Class ConfigMuestASCuanCon
     ''' <remarks></remarks>
     Private Sub leerExcelMuestraX(ByVal direccion As String, ByVal archivo As String)
         Dim dato As Double
-        Dim datorango As Object
         Dim salir As Boolean = False
         Dim i As Integer = 1
-        Dim numero As Integer = 0
         Dim k As Integer
-        Dim sentido As Double = -1
-        Dim numSeparador As Double = -1
         Dim datoLista1 As Double = -1
-        Dim nulo1 As Boolean = False
-        Dim nulo2 As Boolean = False
-        Dim j As Double
-        Dim encontrado As Boolean
         Dim donde As Integer = -1
         Dim encontrado2 As Boolean
         Dim datoLista2 As Double = -1
-        Dim datoLista3 As Double = -1
-        Dim condicionSoloNumeros As Object = False
 
         Dim appexcel As Object
 
@@ -395,20 +384,16 @@ Public Class ConfigMuestASCuanCon
         ' Double, because the catch sets salir. Rows added before that stay in the list.
         While Not (salir)
             i = i + 1
-            numero = numero + 1
             Try
                 ' An empty cell yields Nothing, so this line throws and the catch ends the loop;
                 ' the Trim test covers cells holding only spaces.
                 If appexcel.Range("a" & i).Value.ToString.Trim = "" Then
                     salir = True
                 Else
-                    Dim lista1 As New ListViewItem
                     Dim lista2 As New ListViewItem
                     Dim lista3 As New ListViewItem
                     dato = appexcel.Range("a" & i).Value
-                    datorango = appexcel.Range("b" & i).Value
                     k = 0
-                    j = 0
                     encontrado2 = False
                     ' Pairs the new value with the first row that has a mark but no value, so
                     ' marks entered or imported earlier get their values in order. Only when none
@@ -422,7 +407,6 @@ Public Class ConfigMuestASCuanCon
                                 encontrado2 = True
                             End If
                         End If
-                        j = j + 1
                     Next k
                     datoLista1 = dato
                     If encontrado2 Then
@@ -436,7 +420,6 @@ Public Class ConfigMuestASCuanCon
                     End If
                 End If
             Catch ex As Exception
-                dato = 0
                 salir = True
             End Try
         End While
@@ -460,23 +443,13 @@ Public Class ConfigMuestASCuanCon
     ''' <remarks></remarks>
     Private Sub leerExcelCondicionMuestraX(ByVal direccion As String, ByVal archivo As String)
         Dim dato As Double
-        Dim datorango As Object
         Dim salir As Boolean = False
         Dim i As Integer = 1
-        Dim numero As Integer = 0
         Dim k As Integer
-        Dim sentido As Double = -1
-        Dim numSeparador As Double = -1
         Dim datoLista1 As Double = -1
-        Dim nulo1 As Boolean = False
-        Dim nulo2 As Boolean = False
-        Dim j As Double
-        Dim encontrado As Boolean
         Dim donde As Integer = -1
         Dim encontrado2 As Boolean
         Dim datoLista2 As Double = -1
-        Dim datoLista3 As Double = -1
-        Dim condicionSoloNumeros As Object = False
         Dim appexcel As Object
 
         ' Same Excel handling as leerExcelMuestraX.
@@ -486,20 +459,17 @@ Public Class ConfigMuestASCuanCon
 
         While Not (salir)
             i = i + 1
-            numero = numero + 1
 
 
             Try
                 If appexcel.Range("a" & i).Value.ToString.Trim = "" Then
                     salir = True
                 Else
-                    Dim lista1 As New ListViewItem
                     Dim lista2 As New ListViewItem
                     Dim lista3 As New ListViewItem
                     dato = appexcel.Range("a" & i).Value
 
                     k = 0
-                    j = 0
                     encontrado2 = False
                     ' Mirror of the value import: each mark fills the first row that has a value
                     ' but no mark, and the rest are appended as rows with an empty value. Any
@@ -512,7 +482,6 @@ Public Class ConfigMuestASCuanCon
                                 encontrado2 = True
                             End If
                         End If
-                        j = j + 1
                     Next k
                     datoLista2 = dato
                     If encontrado2 Then
@@ -527,7 +496,6 @@ Public Class ConfigMuestASCuanCon
                 End If
 
             Catch ex As Exception
-                dato = 0
                 salir = True
             End Try
         End While
@@ -715,7 +683,7 @@ Public Class ConfigMuestASCuanCon
                     Dim valor As Double = -1
                     Dim datoLista1 As Double = -1
                     Dim donde As Integer = -1
-                    Dim condicionSoloNumeros As Object = False
+                    Dim condicionSoloNumeros As Boolean = False
 
                     ' Looks for the first row with a value whose mark does not convert to Double,
                     ' usually an empty mark; condicionSoloNumeros is True when that conversion

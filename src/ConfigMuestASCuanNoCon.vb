@@ -132,32 +132,29 @@ Public Class ConfigMuestASCuanNoCon
 
                     If GenerarMuestra.lstMuestra1.Items.Count > 0 Then
 
+                        'Si hay algún elemento en la muestra principal se pregunta si se desea borrar para importar las demás muestras.
                         Dim continuar As Boolean
                         continuar = True
-
-                        'Si hay algún elemento en la muestra principal se pregunta si se desea borrar para importar las demás muestras.
-                        Dim continuar2 As Boolean
-                        continuar2 = True
 
                         ' Importing replaces the whole current sample; if the user answers No,
                         ' nothing is copied.
                         If ventana.lstMuestras.Items.Count > 0 Then
                             If MsgBox("Se borrará toda la muestra actual. ¿Continuar?", vbYesNo, "Información") = vbYes Then
                                 ventana.lstMuestras.Items.Clear()
-                                continuar2 = True
+                                continuar = True
                             Else
-                                continuar2 = False
+                                continuar = False
                             End If
                         End If
 
-                        If continuar2 Then
+                        If continuar Then
                             'Verificaciones previas para importar correctamente las muestras.
                             If GenerarMuestra.lstMuestra1.Items.Count > 0 Then
 
 
                                 For i As Integer = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
                                     ' Only the first column text of each generated row is copied.
-                                    Dim l As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(GenerarMuestra.lstMuestra1.Items(i).SubItems(0).Text.Clone().ToString())
+                                    Dim l As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(GenerarMuestra.lstMuestra1.Items(i).SubItems(0).Text)
                                     ventana.lstMuestras.Items.Add(l)
                                 Next
 
@@ -168,7 +165,7 @@ Public Class ConfigMuestASCuanNoCon
 
                             MsgBox("Se ha terminado de importar la muestra.", vbInformation, "Información")
 
-                        End If 'If continuar 2
+                        End If 'If continuar
                     Else
                         MsgBox("Asegúrate de que la muestra generada 1 tiene datos.", vbInformation, "Información")
                     End If 'lstMuestra1.Items.Count > 0 para mirar si contiene datos la muestra generada
@@ -262,8 +259,7 @@ Public Class ConfigMuestASCuanNoCon
     ''' <param name="archivo">El nombre del archivo donde está la muestra.</param>
     Private Sub leerExcelMuestraX(ByVal direccion As String, ByVal archivo As String)
 
-        Dim conta As Boolean = False
-        Dim raiz As Double
+        Dim fin As Boolean = False
         Dim num As Integer = 1
         Dim muestra As Double = -1
         Dim excel As Object
@@ -275,13 +271,13 @@ Public Class ConfigMuestASCuanNoCon
         ' folder.
         excel.Workbooks(archivo).activate()
 
-        Do Until conta = True
+        Do Until fin = True
 
             Try
                 ' Reading starts at row 1 of column A. An empty cell returns Nothing, so ToString
                 ' throws and the catch ends the loop. A blank-text cell ends it here.
                 If excel.Range("a" & num).Value.ToString().Trim() = "" Then
-                    conta = True
+                    fin = True
                     Continue Do
                 End If
                 ' A cell that cannot become a Double throws here and ends the import; rows already
@@ -290,8 +286,7 @@ Public Class ConfigMuestASCuanNoCon
                 Dim l As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(CStr(muestra))
                 ventana.lstMuestras.Items.Add(l)
             Catch ex As Exception
-                raiz = 0.0
-                conta = True
+                fin = True
             End Try
 
             num = num + 1

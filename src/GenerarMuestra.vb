@@ -678,8 +678,7 @@ Public Class GenerarMuestra
     Public Sub leerExcel(ByVal direccion As String, ByVal archivo As String)
         Dim celda As Integer
         Dim fin As Boolean = False
-        Dim dato, numAux As Double
-        numAux = -1
+        Dim dato As Double
 
         Dim xlApp, xlLibro As Object
         xlApp = CreateObject("Excel.Application") ' Creamos el objeto con la referencia a Excel
@@ -710,7 +709,6 @@ Public Class GenerarMuestra
                 End If
                 celda = celda + 1
             Catch ex As Exception
-                dato = 0
                 fin = True
             End Try
         End While

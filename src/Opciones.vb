@@ -99,9 +99,6 @@ Public Class Opciones
     End Function
 
     Public Sub borrar_menu_contextual()
-        Dim aplica_a As String = ""
-        aplica_a = Application.ExecutablePath.ToString()
-
         'borramos la opción del menú contextual
         Try
             ' Each key is deleted only if it is detected as present. Because there is a single

@@ -189,25 +189,24 @@ Public Class SelecImpresionEstra
 #End Region
 #Region "Evento_Menu Alpha"
     Private Sub menuAlpha1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles menuAlpha1.ItemClicked
-        Dim i As Integer = -1
         Try
             Dim letra As String = ""
-            Dim Maximo As Double = 0
+            Dim Z As Double = 0
             letra = e.ClickedItem.Text
 
             If letra.Contains("0,90") Then
                 ' Z(1-α/2) for a two-sided interval, e.g. 0.95 gives α = 0.05 and Z(0.975) =
                 ' 1.959963985.
-                Maximo = 1.644853627
-                Me.txtZAlfa.Text = Maximo
+                Z = 1.644853627
+                Me.txtZAlfa.Text = Z
                 Me.txtAlfa.Text = 0.9
             ElseIf letra.Contains("0,95") Then
-                Maximo = 1.959963985
-                Me.txtZAlfa.Text = Maximo
+                Z = 1.959963985
+                Me.txtZAlfa.Text = Z
                 Me.txtAlfa.Text = 0.95
             ElseIf letra.Contains("0,99") Then
-                Maximo = 2.575829304
-                Me.txtZAlfa.Text = Maximo
+                Z = 2.575829304
+                Me.txtZAlfa.Text = Z
                 Me.txtAlfa.Text = 0.99
             End If
 
@@ -219,10 +218,8 @@ Public Class SelecImpresionEstra
     End Sub
 
     Private Sub menuAlpha2_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles menuAlpha2.ItemClicked
-        Dim i As Integer = -1
         Try
             Dim letra As String = ""
-            Dim Maximo As Double = 0
             letra = e.ClickedItem.Text
 
             If letra.Contains("0,90") Then

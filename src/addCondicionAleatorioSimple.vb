@@ -29,11 +29,10 @@ Public Class addCondicionAleatorioSimple
             Dim valor_condicion As Double = -1
             Dim lugar_valor_subPoblacion As Integer = -1
             Dim encontrado As Boolean = False
-            Dim nohay As Object = False
+            Dim nohay As Boolean = False
 
             If ventana.lstMuestras.Items.Count > 0 Then
                 'Buscamos si hay ya un subpoblación vacia
-                Dim aux As Integer = 0
                 Dim numero As Double
 
                 For i As Integer = 0 To ventana.lstMuestras.Items.Count - 1 Step 1
