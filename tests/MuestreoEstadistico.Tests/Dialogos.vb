@@ -1,4 +1,4 @@
-''' <summary>The dialogs written for the first commit's callers.</summary>
+''' <summary>The dialogs that add and edit single values.</summary>
 Public Class Dialogos
 
     <Fact>

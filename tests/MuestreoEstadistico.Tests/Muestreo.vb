@@ -1,5 +1,5 @@
-''' <summary>The jobs that need nothing from outside: sampling, qualitative estimates, print choices.</summary>
-Public Class PrimerosTrabajos
+''' <summary>Sampling from a population, qualitative estimates and the print choices.</summary>
+Public Class Muestreo
 
     <Fact>
     Public Sub Cualitativo_estima_proporcion_intervalos_y_tamaño()
