@@ -232,18 +232,18 @@ Public Class AleatorioSimpleCualitativo
         Return suma / lstMuestras.Items.Count
     End Function
 
-    Private Function tamaProporcion(ByVal error_resultado_evaluar_expresion As Double) As Double
+    Private Function tamaProporcion(ByVal cota_error As Double) As Double
         ' Sample size needed to estimate the proportion within a maximum error e, with p taken
         ' from the current sample. Example: N = 1000, p = 0.5 and e = 0.05 give (250 + 2.5) / (2.5
         ' + 0.25) = 91.8. The caller rounds this to four decimals and does not round it up to a
         ' whole unit.
-        Return ((CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion())) + ((error_resultado_evaluar_expresion ^ 2) * CDbl(txtTamaPo.Text))) / ((error_resultado_evaluar_expresion ^ 2 * CDbl(txtTamaPo.Text)) + (proporcion() * (1 - proporcion())))
+        Return ((CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion())) + ((cota_error ^ 2) * CDbl(txtTamaPo.Text))) / ((cota_error ^ 2 * CDbl(txtTamaPo.Text)) + (proporcion() * (1 - proporcion())))
     End Function
 
-    Private Function tamaTotalClase(ByVal error_resultado_evaluar_expresion As Double) As Double
+    Private Function tamaTotalClase(ByVal cota_error As Double) As Double
         ' Same size rule for the class total. With N = 1000, p = 0.5 and e = 50 it gives (250000 +
         ' 2500) / (250 + 2500) = 91.8. This matches the proportion case with e / N = 0.05.
-        Return (((CDbl(txtTamaPo.Text) ^ 2) * proporcion() * (1 - proporcion())) + (error_resultado_evaluar_expresion ^ 2)) / ((CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion())) + (error_resultado_evaluar_expresion ^ 2))
+        Return (((CDbl(txtTamaPo.Text) ^ 2) * proporcion() * (1 - proporcion())) + (cota_error ^ 2)) / ((CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion())) + (cota_error ^ 2))
     End Function
 
     Private Function estimadorProporcion() As Double

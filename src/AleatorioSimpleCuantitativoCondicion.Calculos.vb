@@ -268,32 +268,32 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         Return Sqrt(1 / alpha)
     End Function
     'Devuelve el tamaño de la muestra con la media
-    'Entrada: caota de error
-    Private Function tamaMedia(ByVal error_resultado_evaluar_expresion As Double) As Double
+    'Entrada: cota de error
+    Private Function tamaMedia(ByVal cota_error As Double) As Double
         ' Computes n = N·S²/(e²·N + S²). With N = 1000, S² = 25 and e = 0.5 this gives 25000/275 ≈
         ' 90.909. The result is not rounded up to a whole sample.
-        Return (CDbl(txtTamaPo.Text) * cuasivarianza()) / (error_resultado_evaluar_expresion ^ 2 * CDbl(txtTamaPo.Text) + cuasivarianza())
+        Return (CDbl(txtTamaPo.Text) * cuasivarianza()) / (cota_error ^ 2 * CDbl(txtTamaPo.Text) + cuasivarianza())
     End Function
     'Devuelve el tamaño de la muestra con el total
-    'Entrada: caota de error
-    Private Function tamaTotal(ByVal error_resultado_evaluar_expresion As Double) As Double
+    'Entrada: cota de error
+    Private Function tamaTotal(ByVal cota_error As Double) As Double
         ' Equivalent to N²·S²/(e² + N·S²). With N = 100, S² = 4 and e = 20 this gives 40000/800 =
         ' 50.
-        Return (CDbl(txtTamaPo.Text) ^ 3 * cuasivarianza()) / (error_resultado_evaluar_expresion ^ 2 * CDbl(txtTamaPo.Text) + CDbl(txtTamaPo.Text) ^ 2 * cuasivarianza())
+        Return (CDbl(txtTamaPo.Text) ^ 3 * cuasivarianza()) / (cota_error ^ 2 * CDbl(txtTamaPo.Text) + CDbl(txtTamaPo.Text) ^ 2 * cuasivarianza())
     End Function
     'Devuelve el tamaño de la muestra con la proporción
-    'Entrada: caota de error
-    Private Function tamaProporcion(ByVal error_resultado_evaluar_expresion As Double) As Double
+    'Entrada: cota de error
+    Private Function tamaProporcion(ByVal cota_error As Double) As Double
         ' Computes (N·p(1 − p) + e²·N)/(e²·N + p(1 − p)). With N = 1000, p = 0.5 and e = 0.05 this
         ' gives 252.5/2.75 ≈ 91.818. When p is 0 or 1 and e is not 0, the result is 1.
-        Return (CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion()) + error_resultado_evaluar_expresion ^ 2 * CDbl(txtTamaPo.Text)) / (error_resultado_evaluar_expresion ^ 2 * CDbl(txtTamaPo.Text) + proporcion() * (1 - proporcion()))
+        Return (CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion()) + cota_error ^ 2 * CDbl(txtTamaPo.Text)) / (cota_error ^ 2 * CDbl(txtTamaPo.Text) + proporcion() * (1 - proporcion()))
     End Function
     'Devuelve el valor del cálculo del tamaño de la muestra mediante el total de la clase
-    'Entrada: caota de error
-    Private Function tamaTotalClase(ByVal error_resultado_evaluar_expresion As Double) As Double
+    'Entrada: cota de error
+    Private Function tamaTotalClase(ByVal cota_error As Double) As Double
         ' Computes (N²·p(1 − p) + e²)/(N·p(1 − p) + e²). With N = 100, p = 0.5 and e = 10 this
         ' gives 2600/125 = 20.8. When p is 0 or 1 and e is not 0, the result is 1.
-        Return (CDbl(txtTamaPo.Text) ^ 2 * proporcion() * (1 - proporcion()) + error_resultado_evaluar_expresion ^ 2) / (CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion()) + error_resultado_evaluar_expresion ^ 2)
+        Return (CDbl(txtTamaPo.Text) ^ 2 * proporcion() * (1 - proporcion()) + cota_error ^ 2) / (CDbl(txtTamaPo.Text) * proporcion() * (1 - proporcion()) + cota_error ^ 2)
     End Function
     'Devuelve el estimador de la media
     Private Function estimadorMedia() As Double

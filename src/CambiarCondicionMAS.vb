@@ -30,7 +30,7 @@ Public Class CambiarCondicionMAS
             Dim numero As Double
             ' CDbl parses with the current culture, so the decimal separator the user types must
             ' match it.
-            numero = CType(CDbl(txtNumero.Text), Double)
+            numero = CDbl(txtNumero.Text)
         Catch ex As Exception
             valido = False
             ErrorProvider1.SetError(txtNumero, "Error: Dato incorrecto")

@@ -127,7 +127,7 @@ Public Class Opciones
     Public Sub escribir_menu_contextualXLS()
         Dim aplica_a As String = ""        'para xls
         Dim oShell As Object
-        Dim tabla As Object
+        Dim tipo_fichero As Object
         Dim ruta_completa As String
         Try
             'crear con regedit en HKEY_LOCAL_MACHINE\SOFTWARE\Classes\.xls
@@ -136,23 +136,20 @@ Public Class Opciones
                 ' The default value of the extension key is normally the file type name that
                 ' Explorer uses, so the entry is written under that type's key rather than under
                 ' the extension itself. This is why six locations are checked elsewhere.
-                tabla = oShell.RegRead("HKEY_CLASSES_ROOT\.xls\") 'Si no está en el menú. Evitar que se queje.
+                tipo_fichero = oShell.RegRead("HKEY_CLASSES_ROOT\.xls\") 'Si no está en el menú. Evitar que se queje.
             Catch ex As Exception
                 ' If the extension key cannot be read, the entry goes directly under ".xls".
-                tabla = ".xls"
+                tipo_fichero = ".xls"
             End Try
-            If tabla = "" Then tabla = ".xls"
-            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tabla & "\Shell\MuestreoEstadistico\", "Utilizar en ME")
+            If tipo_fichero = "" Then tipo_fichero = ".xls"
+            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tipo_fichero & "\Shell\MuestreoEstadistico\", "Utilizar en ME")
             ruta_completa = Application.ExecutablePath.ToString()
-            aplica_a = ""
-            ' After the backslashes are removed this is ` "%1"`. With ruta_completa =
-            ' C:\ME\app.exe, the stored command becomes `"C:\ME\app.exe" "%1"`, which passes the
-            ' clicked workbook as one quoted argument.
-            aplica_a = " \""%1\"""
-            aplica_a = aplica_a.Replace("\", "")
+            ' This is ` "%1"`. With ruta_completa = C:\ME\app.exe, the stored command becomes
+            ' `"C:\ME\app.exe" "%1"`, which passes the clicked workbook as one quoted argument.
+            aplica_a = " ""%1"""
 
             ' Explorer runs the default value of the command subkey when the menu entry is chosen.
-            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tabla & "\Shell\MuestreoEstadistico\command\", Chr(34) & ruta_completa & Chr(34) & aplica_a)
+            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tipo_fichero & "\Shell\MuestreoEstadistico\command\", Chr(34) & ruta_completa & Chr(34) & aplica_a)
             ' The file is rewritten on every add, so it always names the key used last. Any
             ' failure to write it is ignored.
             If System.IO.File.Exists(Application.StartupPath & "\borrarxls.reg") Then
@@ -163,7 +160,7 @@ Public Class Opciones
                     escribir.WriteLine()
                     ' The minus sign makes a merged .reg file delete the whole key. This file can
                     ' undo the change without the program.
-                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tabla.ToString & "\shell\MuestreoEstadistico]")
+                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tipo_fichero.ToString & "\shell\MuestreoEstadistico]")
                     escribir.Close()
                 Catch ex As Exception
 
@@ -174,7 +171,7 @@ Public Class Opciones
                     Dim escribir As System.IO.StreamWriter = New System.IO.StreamWriter(Application.StartupPath & "\borrarxls.reg")
                     escribir.WriteLine("Windows Registry Editor Version 5.00")
                     escribir.WriteLine()
-                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tabla.ToString & "\shell\MuestreoEstadistico]")
+                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tipo_fichero.ToString & "\shell\MuestreoEstadistico]")
                     escribir.Close()
                 Catch ex As Exception
 
@@ -191,25 +188,23 @@ Public Class Opciones
     Public Sub escribir_menu_contextualXLSX()
         Dim aplica_a As String = ""        'para xlsx
         Dim oShell As Object
-        Dim tabla As Object
+        Dim tipo_fichero As Object
         Dim ruta_completa As String
         Try
             'crear con regedit en HKEY_LOCAL_MACHINE\SOFTWARE\Classes\.xlsx
             oShell = CreateObject("WScript.Shell")
             Try
                 ' This follows the same file type lookup as for .xls. The fallback is ".xlsx".
-                tabla = oShell.RegRead("HKEY_CLASSES_ROOT\.xlsx\")
+                tipo_fichero = oShell.RegRead("HKEY_CLASSES_ROOT\.xlsx\")
             Catch ex As Exception
-                tabla = ".xlsx"
+                tipo_fichero = ".xlsx"
             End Try
 
-            If tabla = "" Then tabla = ".xlsx"
-            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tabla & "\Shell\MuestreoEstadistico\", "Utilizar en ME")
+            If tipo_fichero = "" Then tipo_fichero = ".xlsx"
+            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tipo_fichero & "\Shell\MuestreoEstadistico\", "Utilizar en ME")
             ruta_completa = Application.ExecutablePath.ToString()   'Esta ruta es la que guardamos
-            aplica_a = ""
-            aplica_a = " \""%1\"""
-            aplica_a = aplica_a.Replace("\", "")
-            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tabla & "\Shell\MuestreoEstadistico\command\", Chr(34) & ruta_completa & Chr(34) & aplica_a)
+            aplica_a = " ""%1"""
+            oShell.RegWrite("HKEY_CLASSES_ROOT\" & tipo_fichero & "\Shell\MuestreoEstadistico\command\", Chr(34) & ruta_completa & Chr(34) & aplica_a)
             If System.IO.File.Exists(Application.StartupPath & "\borrarxlsx.reg") Then
                 Try
                     System.IO.File.Delete(Application.StartupPath & "\borrarxlsx.reg")
@@ -218,7 +213,7 @@ Public Class Opciones
                     escribir.WriteLine("Windows Registry Editor Version 5.00")
                     escribir.WriteLine()
                     ' This is the undo file for .xlsx. It has the same form as borrarxls.reg.
-                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tabla.ToString & "\shell\MuestreoEstadistico]")
+                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tipo_fichero.ToString & "\shell\MuestreoEstadistico]")
                     escribir.Close()
                 Catch ex As Exception
 
@@ -228,7 +223,7 @@ Public Class Opciones
                     Dim escribir As System.IO.StreamWriter = New System.IO.StreamWriter(Application.StartupPath & "\borrarxlsx.reg")
                     escribir.WriteLine("Windows Registry Editor Version 5.00")
                     escribir.WriteLine()
-                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tabla.ToString & "\shell\MuestreoEstadistico]")
+                    escribir.WriteLine("[-HKEY_CLASSES_ROOT\" & tipo_fichero.ToString & "\shell\MuestreoEstadistico]")
                     escribir.Close()
                 Catch ex As Exception
 

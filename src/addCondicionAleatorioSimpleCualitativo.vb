@@ -22,10 +22,10 @@ Public Class addCondicionAleatorioSimpleCualitativo
 
     Private Sub btAñadir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAñadir.Click
         If rd0.Checked Then
-            Dim lstm As New ListViewItem(CStr(0))
+            Dim lstm As New ListViewItem("0")
             ventana.lstMuestras.Items.Add(lstm)
         ElseIf rd1.Checked Then
-            Dim lstm As New ListViewItem(CStr(1))
+            Dim lstm As New ListViewItem("1")
             ventana.lstMuestras.Items.Add(lstm)
         End If
         ' Runs on every click. This form has no FormClosing recalculation, so closing it without
