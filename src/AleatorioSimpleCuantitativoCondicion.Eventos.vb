@@ -24,10 +24,9 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         Dim fin_fichero As Boolean = False
         Dim x As Integer = 1
 
-        Dim indice1 As Integer = -1
+        Dim indice As Integer = -1
         Dim dato1, dato2 As Double
         dato1 = -1 : dato2 = -1
-        Dim muestraa, muestrab As Double
 
         Dim objetoExcel As Object
 
@@ -60,23 +59,22 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                     If lstMuestras.Items(i).SubItems(1).Text <> "" And _
                          lstMuestras.Items(i).SubItems(0).Text = "" And _
                          cambiar_item = False Then
-                        indice1 = i
+                        indice = i
                         dato2 = lstMuestras.Items(i).SubItems(1).Text
 
                         cambiar_item = True
                     End If
                 Next
 
-                muestraa = dato1 : muestrab = dato2
                 Dim elemento As ListViewItem
 
                 If cambiar_item = True Then
-                    elemento = New ListViewItem(muestraa)
-                    elemento.SubItems.Add(muestrab)
-                    lstMuestras.Items(indice1) = elemento
+                    elemento = New ListViewItem(dato1)
+                    elemento.SubItems.Add(dato2)
+                    lstMuestras.Items(indice) = elemento
 
                 Else
-                    elemento = New ListViewItem(muestraa)
+                    elemento = New ListViewItem(dato1)
                     elemento.SubItems.Add("")
                     lstMuestras.Items.Add(elemento)
 
@@ -116,14 +114,13 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
         'Necesario para ver las hojas a nivel de sistema
         objetoExcel.Workbooks(archivo).activate()
 
-        Dim indice2 As Integer = -1
+        Dim indice As Integer = -1
 
         Dim dato1, dato2 As Double
 
         dato1 = -1
         dato2 = -1
 
-        Dim muestraa, muestrab As Double
 
 
         Do Until fin_fichero = True
@@ -144,7 +141,7 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
                          lstMuestras.Items(i).SubItems(1).Text = "" And _
                          cambiar_item = False Then
 
-                        indice2 = i
+                        indice = i
                         dato2 = lstMuestras.Items(i).SubItems(0).Text
                         cambiar_item = True
                     End If
@@ -152,16 +149,15 @@ Partial Public Class AleatorioSimpleCuantitativoCondicion
 
                 ' Column A holds the condition here, so it goes to the second column while the
                 ' matched value stays in the first.
-                muestraa = dato2 : muestrab = dato1
                 Dim elemento As ListViewItem
 
                 If cambiar_item = True Then
-                    elemento = New ListViewItem(muestraa)
-                    elemento.SubItems.Add(muestrab)
-                    lstMuestras.Items(indice2) = elemento
+                    elemento = New ListViewItem(dato2)
+                    elemento.SubItems.Add(dato1)
+                    lstMuestras.Items(indice) = elemento
                 Else
                     elemento = New ListViewItem("")
-                    elemento.SubItems.Add(muestrab)
+                    elemento.SubItems.Add(dato1)
                     lstMuestras.Items.Add(elemento)
                 End If
             Catch ex As Exception

@@ -218,7 +218,7 @@ Public Class ConfigMuestASCuanCon
             ElseIf generar_muestra_abierto = 1 Then
                 If GenerarMuestra.lstMuestra1.Items.Count > 0 Then
                     Dim respuestaInsertar As Integer
-                    Dim existeM1Lista2 As Boolean = True
+                    Dim continuar As Boolean = True
 
                     ' Replacing the list needs confirmation only when it has rows. A No leaves
                     ' everything as it was and imports nothing.
@@ -226,13 +226,13 @@ Public Class ConfigMuestASCuanCon
                         respuestaInsertar = MsgBox("Se borrará toda la muestra actual y su condición. ¿Continuar?", MsgBoxStyle.YesNo, "Información")
                         If respuestaInsertar = MsgBoxResult.Yes Then
                             ventana.lstMuestras.Items.Clear()
-                            existeM1Lista2 = True
+                            continuar = True
                         Else
-                            existeM1Lista2 = False
+                            continuar = False
                         End If
                     End If
 
-                    If existeM1Lista2 Then
+                    If continuar Then
                         If GenerarMuestra.lstMuestra1.Items.Count > 0 Then
                             Dim i As Integer
                             For i = 0 To GenerarMuestra.lstMuestra1.Items.Count - 1
@@ -367,7 +367,7 @@ Public Class ConfigMuestASCuanCon
         Dim k As Integer
         Dim datoLista1 As Double = -1
         Dim donde As Integer = -1
-        Dim encontrado2 As Boolean
+        Dim encontrado As Boolean
         Dim datoLista2 As Double = -1
 
         Dim appexcel As Object
@@ -394,22 +394,22 @@ Public Class ConfigMuestASCuanCon
                     Dim lista3 As New ListViewItem
                     dato = appexcel.Range("a" & i).Value
                     k = 0
-                    encontrado2 = False
+                    encontrado = False
                     ' Pairs the new value with the first row that has a mark but no value, so
                     ' marks entered or imported earlier get their values in order. Only when none
                     ' is left is a new row appended with an empty mark. The whole list is scanned
                     ' again for every Excel row.
                     For k = 0 To ventana.lstMuestras.Items.Count - 1
                         If Not (ventana.lstMuestras.Items.Item(k).SubItems.Item(1).Text = "") And ventana.lstMuestras.Items.Item(k).SubItems.Item(0).Text = "" Then
-                            If (Not encontrado2) Then
+                            If (Not encontrado) Then
                                 donde = k
                                 datoLista2 = ventana.lstMuestras.Items.Item(k).SubItems.Item(1).Text
-                                encontrado2 = True
+                                encontrado = True
                             End If
                         End If
                     Next k
                     datoLista1 = dato
-                    If encontrado2 Then
+                    If encontrado Then
                         lista2 = New ListViewItem(datoLista1)
                         lista2.SubItems.Add(datoLista2)
                         ventana.lstMuestras.Items.Item(donde) = lista2
@@ -448,7 +448,7 @@ Public Class ConfigMuestASCuanCon
         Dim k As Integer
         Dim datoLista1 As Double = -1
         Dim donde As Integer = -1
-        Dim encontrado2 As Boolean
+        Dim encontrado As Boolean
         Dim datoLista2 As Double = -1
         Dim appexcel As Object
 
@@ -470,21 +470,21 @@ Public Class ConfigMuestASCuanCon
                     dato = appexcel.Range("a" & i).Value
 
                     k = 0
-                    encontrado2 = False
+                    encontrado = False
                     ' Mirror of the value import: each mark fills the first row that has a value
                     ' but no mark, and the rest are appended as rows with an empty value. Any
                     ' number is accepted as a mark, not only 0 and 1.
                     For k = 0 To ventana.lstMuestras.Items.Count - 1
                         If Not (ventana.lstMuestras.Items.Item(k).SubItems.Item(0).Text = "") And ventana.lstMuestras.Items.Item(k).SubItems.Item(1).Text = "" Then
-                            If (Not encontrado2) Then
+                            If (Not encontrado) Then
                                 donde = k
                                 datoLista1 = ventana.lstMuestras.Items.Item(k).SubItems.Item(0).Text
-                                encontrado2 = True
+                                encontrado = True
                             End If
                         End If
                     Next k
                     datoLista2 = dato
-                    If encontrado2 Then
+                    If encontrado Then
                         lista2 = New ListViewItem(datoLista1)
                         lista2.SubItems.Add(datoLista2)
                         ventana.lstMuestras.Items.Item(donde) = lista2
@@ -683,10 +683,10 @@ Public Class ConfigMuestASCuanCon
                     Dim valor As Double = -1
                     Dim datoLista1 As Double = -1
                     Dim donde As Integer = -1
-                    Dim condicionSoloNumeros As Boolean = False
+                    Dim sinCondicion As Boolean = False
 
                     ' Looks for the first row with a value whose mark does not convert to Double,
-                    ' usually an empty mark; condicionSoloNumeros is True when that conversion
+                    ' usually an empty mark; sinCondicion is True when that conversion
                     ' failed. That row receives the chosen 0 or 1; otherwise a new row with an
                     ' empty value is appended.
                     If ventana.lstMuestras.Items.Count > 0 Then
@@ -694,11 +694,11 @@ Public Class ConfigMuestASCuanCon
                         For i = 0 To ventana.lstMuestras.Items.Count - 1
                             Try
                                 datoConversion = ventana.lstMuestras.Items.Item(i).SubItems.Item(1).Text
-                                condicionSoloNumeros = False
+                                sinCondicion = False
                             Catch ex As Exception
-                                condicionSoloNumeros = True
+                                sinCondicion = True
                             End Try
-                            If Not (ventana.lstMuestras.Items.Item(i).SubItems.Item(0).Text = "") And condicionSoloNumeros = True Then
+                            If Not (ventana.lstMuestras.Items.Item(i).SubItems.Item(0).Text = "") And sinCondicion = True Then
                                 If Not numeroYaExiste Then
                                     donde = i
                                     datoLista1 = ventana.lstMuestras.Items.Item(i).SubItems.Item(0).Text
